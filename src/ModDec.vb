@@ -1,0 +1,173 @@
+Option Strict Off
+Option Explicit On
+Imports System.Runtime.InteropServices
+Imports VB = Microsoft.VisualBasic
+Module ModDec
+    Delegate Function DelegateCallBack(ByVal hwnd As Long, ByVal lparam As Long) As Long
+    Public mCancel As Boolean
+    Public Delegate Sub MySubDelegate()
+    Public Declare Function UnhookWindowsHookEx Lib "coredll.dll" _
+    (ByVal hHook As Long) As Long
+    ''' <summary>
+    ''' Handle of the installed hook, which WinProc1 and WinProc2 use to remove it.
+    ''' </summary>
+    Public hHook As Long
+    Public Declare Function GetWindowLong Lib "coredll.dll" Alias "GetWindowLongA" _
+    (ByVal hwnd As Long, ByVal nIndex As Long) As Long
+    Public Declare Function GetCurrentThreadId Lib "coredll.dll" () As Long
+    Public Declare Function SetWindowsHookEx Lib "coredll.dll" _
+        Alias "SetWindowsHookExA" _
+    (ByVal idHook As Long, _
+     ByVal lpfn As DelegateCallBack, _
+     ByVal hmod As Long, ByVal _
+     dwThreadId As Long) As Long
+    Public Declare Function SetWindowPos Lib "coredll.dll" _
+    (ByVal hwnd As Long, _
+    ByVal hWndInsertAfter As Long, _
+    ByVal x As Long, _
+    ByVal y As Long, _
+    ByVal cx As Long, _
+    ByVal cy As Long, _
+    ByVal wFlags As Long) As Long
+    Public Declare Function GetWindowRect Lib "coredll.dll" _
+    (ByVal hwnd As Long, _
+    ByVal lpRect As RECT) As Long
+    Public Declare Function SetTimer Lib "user32" _
+    (ByVal hwnd As Long, _
+    ByVal nIDEvent As Long, _
+    ByVal uElapse As Long, _
+    ByVal lpTimerFunc As Long) As Long
+
+    Public Declare Function TranslateMessage Lib "user32" _
+    (ByVal lpMsg As MSG) As Long
+
+    Public Declare Function DispatchMessage Lib "user32" Alias "DispatchMessageA" _
+        (ByVal lpMsg As MSG) As Long
+
+    Public Declare Function KillTimer Lib "user32" _
+    (ByVal hwnd As Long, _
+    ByVal nIDEvent As Long) As Long
+
+    Public Structure RECT
+        Dim Left As Long
+        Dim Top As Long
+        Dim Right As Long
+        Dim Bottom As Long
+    End Structure
+
+    Public Structure MSG
+        Dim hwnd As Long
+        Dim message As Long
+        Dim wParam As Long
+        Dim lParam As Long
+        Dim time As Long
+        Dim ptX As Long
+        Dim ptY As Long
+    End Structure
+    Public Const GWL_HINSTANCE As Integer = (-6)
+    Public Const SWP_NOSIZE As Integer = &H1
+    Public Const SWP_NOZORDER As Integer = &H4
+    Public Const SWP_NOACTIVATE As Integer = &H10
+    Public Const HCBT_ACTIVATE As Integer = 5
+    Public Const WH_CBT As Integer = 5
+
+    ''' <summary>
+    ''' A return of 0 from a CBT hook lets the activation go ahead.
+    ''' </summary>
+    Public Function WinProc1(ByVal lMsg As Long, ByVal wParam As Long, ByVal lParam As Long) As Long
+        If lMsg = HCBT_ACTIVATE Then
+            ' Moves the window to 0,0 while keeping its size and z-order and without activating
+            ' it.
+            SetWindowPos(wParam, 0, 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOZORDER Or SWP_NOACTIVATE)
+            ' Unhooking here limits the move to the first window activated after the hook is set.
+            UnhookWindowsHookEx(hHook)
+        End If
+        WinProc1 = 0
+    End Function
+
+    Public Function WinProc2(ByVal lMsg As Long, ByVal wParam As Long, ByVal lParam As Long) As Long
+        Dim rectForm As RECT, rectMsg As RECT
+        If lMsg = HCBT_ACTIVATE Then
+            GetWindowRect(Form1.Height, rectForm)
+            GetWindowRect(wParam, rectMsg)
+            ' Centres the activated window over rectForm: a form spanning 100 to 500 and a box 200
+            ' wide give x = 100 + 200 - 100 = 200.
+            Dim x As Long = CLng(rectForm.Left + (rectForm.Right - rectForm.Left) / 2 - (rectMsg.Right - rectMsg.Left) / 2)
+            Dim y As Long = CLng(rectForm.Top + (rectForm.Bottom - rectForm.Top) / 2 - (rectMsg.Bottom - rectMsg.Top) / 2)
+            SetWindowPos(wParam, 0, x, y, 0, 0, SWP_NOSIZE Or SWP_NOZORDER Or SWP_NOACTIVATE)
+            ' The hook removes itself after the first activation, so only one window is moved.
+            UnhookWindowsHookEx(hHook)
+        End If
+        WinProc2 = 0
+    End Function
+
+    '=== Declarations specific to the demo ===========
+
+    Private Sub TimerProc()
+        mCancel = True
+    End Sub
+    Public Sub Wait(ByVal mSecs As Long)
+        Dim lTimerID As Long
+        Dim mTimerProc As New MySubDelegate(AddressOf TimerProc)
+        lTimerID = 1
+        Dim timerMsg As New MSG
+        'Set the timer
+        lTimerID = SetTimer(0, 0, mSecs, lTimerID)
+        ' The loop below ends only when something sets mCancel to True.
+        mCancel = False
+
+        'Loop until mCancel = True (set in the callback function)
+
+        While mCancel = False
+            TranslateMessage(timerMsg)
+            'The timer will cause messages to be sent 
+            'to the callexternal procedure that executes 
+            'the external TimerProc()
+            DispatchMessage(timerMsg)
+        End While
+
+        'Stop and release the system resoure
+        KillTimer(0, lTimerID)
+    End Sub
+
+    ''' <summary>
+    ''' Returns only once btnLastCard is hidden, and that can only happen in a handler dispatched
+    ''' from this loop; if nothing hides it, this never returns.
+    ''' </summary>
+    Public Sub waituntilbtlastcardclick()
+        Dim message As New Message1
+        While cribbage.btnLastCard.Visible = True
+            ' A flags value of 0 only checks for a waiting message without removing it, so
+            ' GetMessage takes it next and never blocks here.
+            If PeekMessage(message, IntPtr.Zero, 0, 0, 0) Then
+                GetMessage(message, IntPtr.Zero, 0, 0)
+                DispatchMessage(message)
+            Else
+
+            End If
+        End While
+    End Sub
+    ''' <summary>
+    ''' Mirrors MSG, with pointer-sized fields declared as IntPtr.
+    ''' </summary>
+    Public Structure Message1
+        Dim hWnd As IntPtr
+        Dim msg As UInteger
+        Dim wParam As IntPtr
+        Dim lParam As IntPtr
+        Dim time As UInteger
+        Dim p As Point
+    End Structure
+    <DllImport("coredll.dll")> _
+    Public Function PeekMessage(ByVal msg As Message1, ByVal hWnd As IntPtr, _
+    ByVal messageFilterMin As UInteger, ByVal messageFilterMax As UInteger, _
+    ByVal flags As UInteger) As Boolean
+    End Function
+    <DllImport("coredll.dll")> _
+    Public Function GetMessage(ByVal msg As Message1, ByVal hWnd As IntPtr, _
+    ByVal messageFilterMin As UInteger, ByVal messageFilterMax As UInteger) As Boolean
+    End Function
+    <DllImport("coredll.dll")> _
+    Public Function DispatchMessage(ByRef msg As Message1) As IntPtr
+    End Function
+End Module
