@@ -88,7 +88,7 @@ Module ModDec
     Public Function WinProc2(ByVal lMsg As Long, ByVal wParam As Long, ByVal lParam As Long) As Long
         Dim rectForm As RECT, rectMsg As RECT
         If lMsg = HCBT_ACTIVATE Then
-            GetWindowRect(Form1.Height, rectForm)
+            GetWindowRect(cribbage.Height, rectForm)
             GetWindowRect(wParam, rectMsg)
             ' Centres the activated window over rectForm: a form spanning 100 to 500 and a box 200
             ' wide give x = 100 + 200 - 100 = 200.
@@ -170,4 +170,38 @@ Module ModDec
     <DllImport("coredll.dll")> _
     Public Function DispatchMessage(ByRef msg As Message1) As IntPtr
     End Function
+
+    '=== Game state shared by the forms ===========
+    Public cardtxt(13) As String 'the deal: 1-6 player, 7-12 computer, 13 starter
+    Public cCardtxt(5) As String 'computer's hand
+    Public crib(4) As String
+    Public ComputerDealer As Boolean
+    Public ComputerPlaysFirst As Boolean
+    Public cur_dir As String
+    Public playerlblDealerTop As Integer
+    Public playerpicCribTop As Integer
+    Public computerlblDealerTop As Integer
+    Public computerpicCribTop As Integer
+    Public sr_dupl As System.IO.StreamReader
+    Public MugginsCalled As Boolean
+    Public globknob As String = ""
+    Public Registered As Boolean
+    Public BackgroundColour As Color
+    Public TextColour As Color
+    Public Const LogFile As String = "crblog.txt"
+
+    ''' <summary>
+    ''' Appends one line to the game's log file in cur_dir.
+    ''' </summary>
+    Public Sub writetolog(ByVal text As String)
+        Dim sw As New System.IO.StreamWriter(cur_dir + "\" + LogFile, True)
+        sw.WriteLine(text)
+        sw.Close()
+    End Sub
+
+    Public Sub ChangeTextColour(ByVal frm As Form, ByVal colour As Color)
+        For Each ctl As Control In frm.Controls
+            If TypeOf ctl Is Label Then ctl.ForeColor = colour
+        Next
+    End Sub
 End Module

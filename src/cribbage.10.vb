@@ -8,7 +8,7 @@ Partial Public Class cribbage
 
     ''' <summary>
     ''' Runs only once either score passes 120, since 121 wins. It loads totals from crbgames.crb
-    ''' and the stake settings from Scoring.ini, and fills in frmGameOver. After the dialog closes
+    ''' and the stake settings from scoring.ini, and fills in frmGameOver. After the dialog closes
     ''' it saves the totals and restarts through frmCrib_Load.
     ''' </summary>
     Public Sub SeeIFGameOver()
@@ -73,10 +73,10 @@ Partial Public Class cribbage
 
             '=====================================================
             '===================================================
-            'get misc. scores etc. from Scoring.ini
+            'get misc. scores etc. from scoring.ini
 
-            file = cur_dir + "\Scoring.ini"
-            If Dir("Scoring.ini") = "" Then
+            file = cur_dir + "\scoring.ini"
+            If Dir("scoring.ini") = "" Then
                 sw = New StreamWriter(file, False)
                 sw.WriteLine("txtEachPoint=1") '#1
                 sw.WriteLine("cboCurrency=penny") '#2

@@ -173,7 +173,7 @@ Partial Public Class cribbage
         playerlblDealerTop = 3
         playerpicCribTop = 20
 
-        cur_dir = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase)
+        cur_dir = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
 
         ' This must run before any of the loops below, because they index the control arrays it
         ' fills.

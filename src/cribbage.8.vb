@@ -7,7 +7,7 @@ Partial Public Class cribbage
     ''' Finds the longest run among the most recent cards, checking the last 3, then the last 4, and
     ''' so on up to cardcount. Returns 0 when there are fewer than 3 cards or no run of 3 or more.
     ''' </summary>
-    Function DeterminePlaySequence(ByVal playarray() As Object, ByVal cardcount) As Object
+    Function DeterminePlaySequence(ByVal playarray() As Object, ByVal cardcount As Object) As Object
 
         ' Uses slots 1..start, so cardcount must not exceed 10.
         Static ActualPlayarray(10)
