@@ -406,8 +406,9 @@ Partial Public Class cribbage
                     OKFlag = "CutCardShown"
                     txtInput.Visible = False
 
-                    ' The lower card takes the first crib, and the dealer's opponent plays first.
-                    If rankcomp < rankplay Then
+                    ' The lower card takes the first crib, and the dealer's opponent plays first. The
+                    ' ranks are held as text, so they are compared as numbers (10 above 9).
+                    If Val(rankcomp) < Val(rankplay) Then
                         lblMsg.Text = "Computer has the lowest card so gets the first crib"
                         ComputerDealer = True
                         ComputerPlaysFirst = False

@@ -26,6 +26,9 @@ Partial Public Class cribbage
         ' GameOver is cleared on every click, so only a SeeIFGameOver call made during this
         ' click can stop the handler.
         GameOver = False
+        ' Under Mono the card keeps the mouse until this handler returns, so without this the
+        ' first click on OK during the waits below would come back here as a card click.
+        picPlayerHand(Index).Capture = False
         lblPscoreMsg.Text = ""
         lblCscoreMsg.Text = ""
 

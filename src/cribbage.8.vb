@@ -131,12 +131,18 @@ Partial Public Class cribbage
 
         If mnuAllowCompOverscore.Checked = True Then
             frmCustMsgBox.cmdMuggins.Visible = True
+            ' The count waits in frmCustMsgBox until OK or Muggins! hides it.
+            frmCustMsgBox.Text = msgboxtitle
+            frmCustMsgBox.msg.Text = msgboxtitle + vbLf + msgboxtxt
+            frmCustMsgBox.Show()
+            Do While frmCustMsgBox.Visible
+                DoEvents()
+            Loop
         Else
             frmCustMsgBox.cmdMuggins.Visible = False
 
+            CustMsgBox(msgboxtxt, msgboxtitle)
         End If
-
-        CustMsgBox(msgboxtxt, msgboxtitle)
 
         If MugginsCalled = True Then
 

@@ -2138,7 +2138,7 @@ Partial Class cribbage
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(640, 280)
+        Me.ClientSize = New System.Drawing.Size(640, 390)
         Me.Controls.Add(Me.lblMsgBox)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.PictureBox1D)

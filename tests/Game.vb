@@ -54,8 +54,7 @@ Public Class Game
     ''' <summary>Cuts at position 20, then deals the given line (13 codes each followed by a space)
     ''' through the Duplicate reader, or a random deal when line is Nothing.</summary>
     Public Sub Deal(Optional ByVal line As String = Nothing, Optional ByVal computerDeals As Boolean = False)
-        Form.txtInput.Visible = True
-        Form.btnOK.Visible = True
+        Click(Form.picDeck)
         Form.txtInput.Text = "20"
         Form.btnOK.PerformClick()
         ComputerDealer = computerDeals
