@@ -68,6 +68,112 @@ Partial Public Class cribbage
     Private Sub cHole0_Click(sender As System.Object, e As System.EventArgs) Handles cHole0.Click
     End Sub
 
+    Private Sub mnuNewGame_Click(sender As System.Object, e As System.EventArgs) Handles mnuNewGame.Click
+        btnResponseOK = True
+        frmCrib_Load(sender, e)
+    End Sub
+
+    Private Sub mnuReplay_Click(sender As System.Object, e As System.EventArgs) Handles mnuReplay.Click
+        mnuReplay.Checked = True
+        DealCards()
+    End Sub
+
+    Private Sub mnuViewLog_Click(sender As System.Object, e As System.EventArgs) Handles mnuViewLog.Click
+        ShowText("View Log", System.IO.File.ReadAllText(cur_dir + "\" + LogFile))
+    End Sub
+
+    Private Sub mnuGameTally_Click(sender As System.Object, e As System.EventArgs) Handles mnuGameTally.Click
+        Dim pair() As String
+        Dim pgames, cgames, pennies As Double
+        If Dir("crbgames.crb") <> "" Then
+            Dim sr As New System.IO.StreamReader(cur_dir + "\crbgames.crb")
+            While sr.Peek() >= 0
+                pair = sr.ReadLine().Split("="c)
+                Select Case pair(0)
+                    Case "pgames"
+                        pgames = Val(pair(1))
+                    Case "cgames"
+                        cgames = Val(pair(1))
+                    Case "ppennies"
+                        pennies = Val(pair(1))
+                End Select
+            End While
+            sr.Close()
+        End If
+        ShowText("View Tally", "You have won " & pgames & " games." & vbCrLf & "Computer has won " & cgames & " games." & vbCrLf & "Balance: " & pennies & " points (positive: you are up).")
+    End Sub
+
+    ''' <summary>
+    ''' Shows text in a scrollable read-only window.
+    ''' </summary>
+    Private Sub ShowText(ByVal title As String, ByVal text As String)
+        Dim frm As New Form
+        Dim txt As New TextBox
+        txt.Multiline = True
+        txt.ReadOnly = True
+        txt.ScrollBars = ScrollBars.Vertical
+        txt.Dock = DockStyle.Fill
+        txt.Text = text
+        frm.Controls.Add(txt)
+        frm.Text = title
+        frm.ClientSize = New Size(400, 300)
+        frm.Show()
+    End Sub
+
+    Private Sub mnuLevel_Click(sender As System.Object, e As System.EventArgs) Handles mnuLevelBeginner.Click, mnuLevelExpert.Click
+        mnuLevelBeginner.Checked = sender Is mnuLevelBeginner
+        mnuLevelExpert.Checked = sender Is mnuLevelExpert
+        SaveOptions()
+    End Sub
+
+    Private Sub mnuOption_Click(sender As System.Object, e As System.EventArgs) Handles mnuAutoScore.Click, mnuAllowCompOverscore.Click, mnuPlayercanbeMugginsed.Click, mnuPegPoints.Click
+        sender.Checked = Not sender.Checked
+        SaveOptions()
+    End Sub
+
+    Private Sub mnuEndGameScoring_Click(sender As System.Object, e As System.EventArgs) Handles mnuEndGameScoring.Click
+        frmScoring.ShowDialog()
+    End Sub
+
+    Private Sub mnuBackgroundColour_Click(sender As System.Object, e As System.EventArgs) Handles mnuBackgroundColour.Click
+        ColorDialog1 = New ColorDialog
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then
+            BackgroundColour = DirectCast(ColorDialog1, ColorDialog).Color
+            Me.BackColor = BackgroundColour
+            SaveOptions()
+        End If
+    End Sub
+
+    Private Sub mnuChangeTextColour_Click(sender As System.Object, e As System.EventArgs) Handles mnuChangeTextColour.Click
+        ColorDialog1 = New ColorDialog
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then
+            TextColour = DirectCast(ColorDialog1, ColorDialog).Color
+            ChangeTextColour(Me, TextColour)
+            SaveOptions()
+        End If
+    End Sub
+
+    Private Sub mnuReg_Click(sender As System.Object, e As System.EventArgs) Handles mnuReg.Click, mnuReg1.Click
+        frmRegMsg.ShowDialog()
+    End Sub
+
+    Private Sub mnuHowToPlay_Click(sender As System.Object, e As System.EventArgs) Handles mnuHowToPlay.Click
+        MsgBox("Click the deck and enter a position from 4 to 48 to cut: the lower card gets the first crib." & vbCrLf & _
+            "Click two cards and OK to discard them to the crib (Hint suggests two)." & vbCrLf & _
+            "Click a card to play it; the count may not pass 31. Click OK after a go or 31." & vbCrLf & _
+            "After the play, enter the points in your hand and crib; Muggins! claims points the computer overstates." & vbCrLf & _
+            "The first to 121 wins.", MsgBoxStyle.OkOnly, "How To Play")
+    End Sub
+
+    Private Sub mnuAbout_Click(sender As System.Object, e As System.EventArgs) Handles mnuAbout.Click
+        MsgBox(Me.Text & vbCrLf & "Version " & My.Application.Info.Version.ToString(), MsgBoxStyle.OkOnly, "About")
+    End Sub
+
+    Private Sub mnuExit_Click(sender As System.Object, e As System.EventArgs) Handles mnuExit.Click
+        ' End stops the program even inside a loop that waits for OK.
+        End
+    End Sub
+
     Private Function OptionChecks() As MenuItem()
         Return New MenuItem() {mnuAutoScore, mnuAllowCompOverscore, mnuPlayercanbeMugginsed, mnuPegPoints}
     End Function
@@ -102,5 +208,16 @@ Partial Public Class cribbage
             Me.BackColor = BackgroundColour
             ChangeTextColour(Me, TextColour)
         End If
+    End Sub
+
+    Private Sub SaveOptions()
+        Dim sw As New System.IO.StreamWriter(cur_dir + "\" + OptionsFile, False)
+        sw.WriteLine("Level=" & IIf(mnuLevelBeginner.Checked, "Beginner", "Expert"))
+        For Each item As MenuItem In OptionChecks()
+            sw.WriteLine(item.Text & "=" & item.Checked)
+        Next
+        sw.WriteLine("Background Colour=" & BackgroundColour.ToArgb())
+        sw.WriteLine("Text Colour=" & TextColour.ToArgb())
+        sw.Close()
     End Sub
 End Class

@@ -196,6 +196,7 @@ Partial Public Class cribbage
         mnuDuplicate.Checked = False
         writetolog("New game started " & Now)
         mnuNewGame.Enabled = False
+        mnuReplay.Enabled = False
         mnuChooseHand.Enabled = False
         RegMsgShown = False
         Call GetOptions()

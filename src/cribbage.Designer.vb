@@ -1524,12 +1524,12 @@ Partial Class cribbage
         '
         'mnuBackgroundColour
         '
-        Me.mnuBackgroundColour.Enabled = False
+        Me.mnuBackgroundColour.Enabled = True
         Me.mnuBackgroundColour.Text = "Change Background Colour..."
         '
         'mnuChangeTextColour
         '
-        Me.mnuChangeTextColour.Enabled = False
+        Me.mnuChangeTextColour.Enabled = True
         Me.mnuChangeTextColour.Text = "Change Text Colour..."
         '
         'mnuReg
