@@ -206,23 +206,9 @@ Partial Public Class cribbage
         picDeck.Visible = True
 
         prevcardcount = 1
-        lastPegPos = 0
-        CurrentPegPos = 0
-        onceround = False
-        ' holes for computer's scores
-        clastPegPos = 0
-        cCurrentPegPos = 0
-        conceround = False
+        ClearPegs()
 
         Timer1.Enabled = False
-
-        ' move all the pegs to the background colour
-        For j = 0 To 60
-            ' Both rows have 61 holes, indexes 0 through 60, which matches how
-            ' loadpicControlstoArray fills hole and chole.
-            chole(j).BackColor = System.Drawing.Color.Black
-            hole(j).BackColor = System.Drawing.Color.Black
-        Next
 
 
         For j = 0 To 5
@@ -289,6 +275,28 @@ Partial Public Class cribbage
             mnuReg.Enabled = False
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Takes both pegs off the board: the peg positions return to 0 and every hole to black.
+    ''' </summary>
+    Private Sub ClearPegs()
+        Dim j As Integer
+        lastPegPos = 0
+        CurrentPegPos = 0
+        onceround = False
+        ' holes for computer's scores
+        clastPegPos = 0
+        cCurrentPegPos = 0
+        conceround = False
+
+        ' move all the pegs to the background colour
+        For j = 0 To 60
+            ' Both rows have 61 holes, indexes 0 through 60, which matches how
+            ' loadpicControlstoArray fills hole and chole.
+            chole(j).BackColor = System.Drawing.Color.Black
+            hole(j).BackColor = System.Drawing.Color.Black
+        Next
     End Sub
 
     ''' <summary>

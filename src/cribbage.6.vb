@@ -41,12 +41,17 @@ Partial Public Class cribbage
                 ' In duplicate play the player always holds the crib, and both scores restart at
                 ' zero.
                 ComputerDealer = False
+                ComputerPlaysFirst = True
                 strDealer = "Your Crib"
                 lblDealer.Text = strDealer
                 lblDealer.Top = playerlblDealerTop
                 picCrib.Top = playerpicCribTop
                 pscore = 0
                 cscore = 0
+                txtpscore.Text = CStr(0)
+                txtcscore.Text = CStr(0)
+                ClearPegs()
+                picDeck.Visible = False
                 lblScore.Visible = True
                 lblYou.Visible = True
                 txtpscore.Visible = True

@@ -19,14 +19,33 @@ Public Class DealTests
     End Sub
 
     <Fact>
-    Public Sub DuplicateDealsTheFirstLineOfCribdupl()
+    Public Sub DuplicateRestartsAtZeroAndTheComputerLeadsThePlayScoredInTableOrder()
         Using g As New Game
-            g.Form.mnuDuplicate.PerformClick()
+            Dim f = g.Form
+            f.mnuPegPoints.Checked = False
+            g.Every(Sub() If f.btnLastCard.Visible Then f.btnLastCard.PerformClick())
+            g.Field("pscore") = 30
+            f.peg("P")
+            ComputerPlaysFirst = False
+            f.mnuDuplicate.PerformClick()
             Dim first = File.ReadAllLines("cribdupl.txt")(0).Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
             Assert.Equal(first, Enumerable.Range(1, 13).Select(Function(i) cardtxt(i)).ToArray())
-            Assert.Contains("Duplicate Play", g.Form.Text)
+            Assert.Contains("Duplicate Play", f.Text)
             Assert.False(ComputerDealer)
-            Assert.Contains("Duplicate Play started", Game.Log())
+            Assert.Equal({"0", "0"}, {f.txtpscore.Text, f.txtcscore.Text})
+            Assert.Equal(Color.Black, f.hole(30).BackColor)
+            Assert.False(f.picDeck.Visible)
+            ' 3D 4S 5S 8H 10S KH against 7S 7C 9C 9D; the computer leads.
+            f.picPlayerHand_Click(4)
+            f.picPlayerHand_Click(5)
+            f.btnDiscard.PerformClick()
+            f.picPlayerHand_Click(3)
+            f.picPlayerHand_Click(0)
+            Dim log = Game.Log()
+            Assert.Contains("Duplicate Play started", log)
+            Assert.Contains("Computer played 7S" & vbLf & "You played 8H" & vbLf & "You get Fifteen for 2. Your Score is  2" & vbLf & _
+                "Computer played 9C" & vbLf & "Computer gets Sequence for 3. Computer's Score is  3" & vbLf & "You played 3D", log)
+            Assert.DoesNotContain("Pair", log)
         End Using
     End Sub
 End Class
