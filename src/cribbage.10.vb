@@ -305,6 +305,10 @@ Partial Public Class cribbage
             ' CribCount is set before picPlayerHand_Click is called.
             CribCount = 1
             btnDiscard.Visible = False
+            ' Replay and Choose Hand belong to the start of a hand: the hand's end and the next deal
+            ' enable them again.
+            mnuReplay.Enabled = False
+            mnuChooseHand.Enabled = False
             picPlayerHand_Click(index)
             lblPscoreMsg.Visible = True
         Else

@@ -38,7 +38,10 @@ Public Class BoardTests
             f.picPlayerHand_Click(0)
             Assert.Equal(159, f.picPlayerHand(0).Top)
             Assert.Equal(2, g.Field("CribCount"))
+            f.mnuReplay.Enabled = True
+            Assert.True(f.mnuChooseHand.Enabled)
             f.btnDiscard.PerformClick()
+            Assert.False(f.mnuReplay.Enabled Or f.mnuChooseHand.Enabled)
             Assert.Equal({"KS", "QS"}, {crib(1), crib(2)})
             Assert.True(f.picStarter.Visible)
             Assert.Equal("3D", f.picStarter.Tag)
