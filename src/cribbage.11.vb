@@ -69,6 +69,8 @@ Partial Public Class cribbage
     End Sub
 
     Private Sub mnuNewGame_Click(sender As System.Object, e As System.EventArgs) Handles mnuNewGame.Click
+        ' As at a game's end, GameOver stops the old hand's code that waits for OK.
+        GameOver = True
         btnResponseOK = True
         frmCrib_Load(sender, e)
     End Sub

@@ -671,6 +671,7 @@ PlayCardType:
                                     Call System.Threading.Thread.Sleep(500)
                                     DoEvents()
                                 Loop
+                                If GameOver = True Then Exit Sub
 
                                 btnLastCard.Visible = False
                                 lblPlayerMsg.Text = "Click on a card to play"
@@ -747,6 +748,7 @@ PlayCardType:
                             Call System.Threading.Thread.Sleep(500)
                             DoEvents()
                         Loop
+                        If GameOver = True Then Exit Sub
                         btnLastCard.Visible = False
                         lblPlayerMsg.Text = "Click on a card to play"
                         lblCscoreMsg.Text = ""

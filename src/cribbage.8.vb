@@ -143,6 +143,8 @@ Partial Public Class cribbage
 
             CustMsgBox(msgboxtxt, msgboxtitle)
         End If
+        ' New Game during a wait for OK sets GameOver, and the old hand scores no more.
+        If GameOver = True Then Exit Sub
 
         If MugginsCalled = True Then
 
@@ -161,6 +163,7 @@ Partial Public Class cribbage
 
 
             Dim PlayerScore As Integer = PlayersResponse("Hand")
+            If GameOver = True Then Exit Sub
 
             ' For a correct call, the player earns cOverscore - cActualScore: 2 if the computer
             ' overstated, 0 if it did not.
@@ -176,10 +179,12 @@ Partial Public Class cribbage
                 If cOverscore <> cActualScore Then
 
                     CustMsgBox("You were correct to Muggins the computer" + Chr(10) + "but you got the score wrong." + Chr(10) + "Computer scores " + CStr(cActualScore) + " points" + Chr(10) + " and an extra 2 points for the false claim." + Chr(10), "Correct Muggins call but wrong score entered")
+                    If GameOver = True Then Exit Sub
                     cscore = cscore + cActualScore + 2
                 Else
 
                     CustMsgBox("Computer scores declared " + CStr(cOverscore) + " points" + Chr(10) + " and an extra 2 points for the insult!" + Chr(10), "Incorrect Muggins call!")
+                    If GameOver = True Then Exit Sub
 
                     cscore = cscore + cOverscore + 2
                 End If
@@ -263,6 +268,11 @@ Partial Public Class cribbage
         Loop
 
         btnOK.Visible = False
+        ' After New Game the entry box is empty and goes, and the callers stop on GameOver.
+        If GameOver = True Then
+            txtInput.Visible = False
+            Return 0
+        End If
 
         Return txtInput.Text
 
@@ -291,6 +301,7 @@ Partial Public Class cribbage
         If mnuAutoScore.Checked Then
 
             CustMsgBox(msgboxtxt, msgboxtitle)
+            If GameOver = True Then Exit Sub
 
             pscore = pscore + pActualScore
 
@@ -327,6 +338,7 @@ Partial Public Class cribbage
         lblMsg.Text = CStr("How many points in ") + CStr(HandType) + CStr("?")
 
         PlayerScore = PlayersResponse("Hand")
+        If GameOver = True Then Exit Sub
 
         Call writetolog("You entered " & PlayerScore & " for " & HandType & " " & playedhand)
 
@@ -369,6 +381,7 @@ Partial Public Class cribbage
 
                     CustMsgBox(msgboxtxt & " Muggins! I score " & Abs(PlayerScore - pActualScore) & " points" & vbLf, msgboxtitle)
                 End If
+                If GameOver = True Then Exit Sub
                 cscore = CInt(cscore + Abs(PlayerScore - pActualScore))
 
             Else

@@ -44,16 +44,40 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub NewGameResetsTheScoresAndBringsBackTheCut()
+    Public Sub NewGameWhileThePlayWaitsForOkStopsTheOldHandAndBringsBackTheCut()
         Using g As New Game
-            g.Deal()
-            g.Field("pscore") = 30
-            g.Form.mnuNewGame.PerformClick()
+            Dim f = g.Form
+            g.Every(Sub() If f.btnLastCard.Visible Then f.mnuNewGame.PerformClick())
+            g.Deal("2C 4C 7C 8H KS QS 8D 9S 9H 9C 1D 1S 3D ", computerDeals:=True)
+            f.picPlayerHand_Click(4)
+            f.picPlayerHand_Click(5)
+            f.btnDiscard.PerformClick()
+            ' 2C 1S 4C 9C 7C 8H makes 31, and OK is awaited.
+            While g.Field("OKFlag") <> "CutCard"
+                f.picPlayerHand_Click(0)
+            End While
+            Assert.Contains("31 for 2", Game.Log())
+            Assert.DoesNotContain("played", Game.Log().Split({"New game started"}, StringSplitOptions.None)(2))
+            Assert.Equal("", f.lblPlayerMsg.Text)
             Assert.Equal(0, g.Field("pscore"))
             Assert.Equal("0", g.Form.txtpscore.Text)
             Assert.True(g.Form.picDeck.Visible)
             Assert.False(g.Form.picPlayerHand(0).Visible)
             Assert.Equal("Pick a card to decide who gets the first crib.", g.Form.lblMsg.Text)
+            Assert.Equal("CutCard", g.Field("OKFlag"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewGameWhileAHandScoreIsAwaitedEndsTheCountWithoutScoring()
+        Using g As New Game
+            Dim f = g.Form
+            g.Deal()
+            g.Every(Sub() If g.Field("OKFlag") = "Hand" Then f.mnuNewGame.PerformClick())
+            g.Field("pscore") = 10
+            f.PlayersMuggins(8, "your hand")
+            Assert.Equal({0, 0}, {g.Field("pscore"), g.Field("cscore")})
+            Assert.False(f.txtInput.Visible)
             Assert.Equal("CutCard", g.Field("OKFlag"))
         End Using
     End Sub
