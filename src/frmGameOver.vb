@@ -1,8 +1,8 @@
 Public Class frmGameOver
 
     Private Sub btnNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNo.Click
-        ' Ends the whole application, not just this dialog as Yes below does.
-        Application.Exit()
+        ' Ends the whole program, as Game > Exit does, not just this dialog as Yes below does.
+        End
     End Sub
 
     Private Sub btnYes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnYes.Click
