@@ -141,7 +141,7 @@ Partial Public Class cribbage
         ColorDialog1 = New ColorDialog
         If ColorDialog1.ShowDialog() = DialogResult.OK Then
             BackgroundColour = DirectCast(ColorDialog1, ColorDialog).Color
-            Me.BackColor = BackgroundColour
+            ChangeBackgroundColour()
             SaveOptions()
         End If
     End Sub
@@ -207,9 +207,18 @@ Partial Public Class cribbage
                 End Select
             End While
             sr.Close()
-            Me.BackColor = BackgroundColour
+            ChangeBackgroundColour()
             ChangeTextColour(Me, TextColour)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The board and the controls that carry the designer's board colour take BackgroundColour.
+    ''' </summary>
+    Private Sub ChangeBackgroundColour()
+        For Each ctl As Control In New Control() {Me, lblMsg, lblPlayerMsg, lblPscoreMsg, lblCscoreMsg, shpCribBoard}
+            ctl.BackColor = BackgroundColour
+        Next
     End Sub
 
     Private Sub SaveOptions()

@@ -14,6 +14,7 @@ Public Class MenuTests
                 Assert.False(other.mnuPegPoints.Checked)
                 Assert.True(other.mnuPlayercanbeMugginsed.Checked)
                 Assert.Equal(Color.Navy.ToArgb(), other.BackColor.ToArgb())
+                Assert.Equal(Color.Navy.ToArgb(), other.lblPscoreMsg.BackColor.ToArgb())
             End Using
         End Using
     End Sub
