@@ -174,6 +174,8 @@ Partial Public Class cribbage
         playerpicCribTop = 20
 
         cur_dir = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
+        ' The files are looked for in the current folder, so that is the program's folder.
+        ChDir(cur_dir)
 
         ' This must run before any of the loops below, because they index the control arrays it
         ' fills.

@@ -3,8 +3,8 @@ Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Starts the game's main form as the program does (its default instance, shown from the
-''' program's folder), and answers the windows it waits on while a test runs.
+''' Starts the game's main form as the program does (its default instance), and answers the
+''' windows it waits on while a test runs.
 ''' </summary>
 Public Class Game
     Implements IDisposable
@@ -13,10 +13,11 @@ Public Class Game
     Private ReadOnly timers As New List(Of Timer)
 
     Public Sub New()
-        Environment.CurrentDirectory = Path.GetDirectoryName(GetType(cribbage).Assembly.Location)
         For Each name In {LogFile, "crbgames.crb", "scoring.ini", "options.ini"}
-            File.Delete(name)
+            File.Delete(Path.Combine(Path.GetDirectoryName(GetType(cribbage).Assembly.Location), name))
         Next
+        ' Started from another folder: the game moves to its own.
+        Environment.CurrentDirectory = Path.GetTempPath()
         JalviTra.My.MyProject.Forms.cribbage = Nothing
         Form = JalviTra.My.MyProject.Forms.cribbage
         Every(Sub() CloseAll("frmRegMsg"))
