@@ -12,7 +12,7 @@ Public Class frmRegMsg
         Me.btnOK = New System.Windows.Forms.Button
         Me.lblRegMsg.Location = New System.Drawing.Point(8, 8)
         Me.lblRegMsg.Size = New System.Drawing.Size(224, 60)
-        Me.lblRegMsg.Text = "This copy of Elnerix's Cribbage is unregistered."
+        Me.lblRegMsg.Text = "This copy is unregistered."
         Me.lblRegMsg.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.btnOK.Location = New System.Drawing.Point(85, 72)
         Me.btnOK.Size = New System.Drawing.Size(70, 23)
