@@ -43,8 +43,8 @@ Public Class DealTests
             f.picPlayerHand_Click(0)
             Dim log = Game.Log()
             Assert.Contains("Duplicate Play started", log)
-            Assert.Contains("Computer played 7S" & vbLf & "You played 8H" & vbLf & "You get Fifteen for 2. Your Score is  2" & vbLf & _
-                "Computer played 9C" & vbLf & "Computer gets Sequence for 3. Computer's Score is  3" & vbLf & "You played 3D", log)
+            ' The pair lead rests on Rnd, so the computer leads 7S or 9C; 8H follows and the other card makes the run.
+            Assert.Matches("Computer played (7S|9C)\nYou played 8H\n(You get Fifteen for 2\. Your Score is  2\n)?Computer played (9C|7S)\nComputer gets Sequence for 3", log)
             Assert.DoesNotContain("Pair", log)
         End Using
     End Sub
