@@ -196,6 +196,7 @@ Partial Public Class cribbage
         Next j
         ' disable duplicate dealt hands
         mnuDuplicate.Checked = False
+        Me.Text = Replace(Me.Text, " - Duplicate Play", "")
         writetolog("New game started " & Now)
         mnuNewGame.Enabled = False
         mnuReplay.Enabled = False

@@ -50,6 +50,7 @@ Public Class MenuTests
             Dim f = g.Form
             g.Every(Sub() If f.btnLastCard.Visible Then f.mnuNewGame.PerformClick())
             g.Deal("2C 4C 7C 8H KS QS 8D 9S 9H 9C 1D 1S 3D ", computerDeals:=True)
+            f.Text &= " - Duplicate Play"
             f.picPlayerHand_Click(4)
             f.picPlayerHand_Click(5)
             f.btnDiscard.PerformClick()
@@ -65,6 +66,7 @@ Public Class MenuTests
             Assert.True(g.Form.picDeck.Visible)
             Assert.False(g.Form.picPlayerHand(0).Visible)
             Assert.Equal("Pick a card to decide who gets the first crib.", g.Form.lblMsg.Text)
+            Assert.DoesNotContain("Duplicate", f.Text)
             Assert.Equal("CutCard", g.Field("OKFlag"))
         End Using
     End Sub
