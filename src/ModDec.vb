@@ -5,64 +5,67 @@ Imports VB = Microsoft.VisualBasic
 Module ModDec
     Delegate Function DelegateCallBack(ByVal hwnd As Long, ByVal lparam As Long) As Long
     Public mCancel As Boolean
-    Public Delegate Sub MySubDelegate()
+    Public Delegate Sub MySubDelegate(ByVal hwnd As IntPtr, ByVal uMsg As Integer, ByVal idEvent As IntPtr, ByVal dwTime As Integer)
     Public Declare Function UnhookWindowsHookEx Lib "coredll.dll" _
-    (ByVal hHook As Long) As Long
+    (ByVal hHook As IntPtr) As Integer
     ''' <summary>
     ''' Handle of the installed hook, which WinProc1 and WinProc2 use to remove it.
     ''' </summary>
     Public hHook As Long
     Public Declare Function GetWindowLong Lib "coredll.dll" Alias "GetWindowLongA" _
-    (ByVal hwnd As Long, ByVal nIndex As Long) As Long
-    Public Declare Function GetCurrentThreadId Lib "coredll.dll" () As Long
+    (ByVal hwnd As IntPtr, ByVal nIndex As Integer) As Integer
+    Public Declare Function GetCurrentThreadId Lib "coredll.dll" () As Integer
     Public Declare Function SetWindowsHookEx Lib "coredll.dll" _
         Alias "SetWindowsHookExA" _
-    (ByVal idHook As Long, _
+    (ByVal idHook As Integer, _
      ByVal lpfn As DelegateCallBack, _
-     ByVal hmod As Long, ByVal _
-     dwThreadId As Long) As Long
+     ByVal hmod As IntPtr, ByVal _
+     dwThreadId As Integer) As IntPtr
     Public Declare Function SetWindowPos Lib "coredll.dll" _
-    (ByVal hwnd As Long, _
-    ByVal hWndInsertAfter As Long, _
-    ByVal x As Long, _
-    ByVal y As Long, _
-    ByVal cx As Long, _
-    ByVal cy As Long, _
-    ByVal wFlags As Long) As Long
+    (ByVal hwnd As IntPtr, _
+    ByVal hWndInsertAfter As IntPtr, _
+    ByVal x As Integer, _
+    ByVal y As Integer, _
+    ByVal cx As Integer, _
+    ByVal cy As Integer, _
+    ByVal wFlags As Integer) As Integer
     Public Declare Function GetWindowRect Lib "coredll.dll" _
-    (ByVal hwnd As Long, _
-    ByVal lpRect As RECT) As Long
+    (ByVal hwnd As IntPtr, _
+    ByRef lpRect As RECT) As Integer
     Public Declare Function SetTimer Lib "user32" _
-    (ByVal hwnd As Long, _
-    ByVal nIDEvent As Long, _
-    ByVal uElapse As Long, _
-    ByVal lpTimerFunc As Long) As Long
+    (ByVal hwnd As IntPtr, _
+    ByVal nIDEvent As IntPtr, _
+    ByVal uElapse As Integer, _
+    ByVal lpTimerFunc As MySubDelegate) As IntPtr
+
+    Public Declare Function GetMessage Lib "user32" Alias "GetMessageA" _
+    (ByRef lpMsg As MSG, ByVal hwnd As IntPtr, ByVal wMsgFilterMin As Integer, ByVal wMsgFilterMax As Integer) As Integer
 
     Public Declare Function TranslateMessage Lib "user32" _
-    (ByVal lpMsg As MSG) As Long
+    (ByRef lpMsg As MSG) As Integer
 
     Public Declare Function DispatchMessage Lib "user32" Alias "DispatchMessageA" _
-        (ByVal lpMsg As MSG) As Long
+        (ByRef lpMsg As MSG) As IntPtr
 
     Public Declare Function KillTimer Lib "user32" _
-    (ByVal hwnd As Long, _
-    ByVal nIDEvent As Long) As Long
+    (ByVal hwnd As IntPtr, _
+    ByVal nIDEvent As IntPtr) As Integer
 
     Public Structure RECT
-        Dim Left As Long
-        Dim Top As Long
-        Dim Right As Long
-        Dim Bottom As Long
+        Dim Left As Integer
+        Dim Top As Integer
+        Dim Right As Integer
+        Dim Bottom As Integer
     End Structure
 
     Public Structure MSG
-        Dim hwnd As Long
-        Dim message As Long
-        Dim wParam As Long
-        Dim lParam As Long
-        Dim time As Long
-        Dim ptX As Long
-        Dim ptY As Long
+        Dim hwnd As IntPtr
+        Dim message As Integer
+        Dim wParam As IntPtr
+        Dim lParam As IntPtr
+        Dim time As Integer
+        Dim ptX As Integer
+        Dim ptY As Integer
     End Structure
     Public Const GWL_HINSTANCE As Integer = (-6)
     Public Const SWP_NOSIZE As Integer = &H1
@@ -88,7 +91,7 @@ Module ModDec
     Public Function WinProc2(ByVal lMsg As Long, ByVal wParam As Long, ByVal lParam As Long) As Long
         Dim rectForm As RECT, rectMsg As RECT
         If lMsg = HCBT_ACTIVATE Then
-            GetWindowRect(cribbage.Height, rectForm)
+            GetWindowRect(cribbage.Handle, rectForm)
             GetWindowRect(wParam, rectMsg)
             ' Centres the activated window over rectForm: a form spanning 100 to 500 and a box 200
             ' wide give x = 100 + 200 - 100 = 200.
@@ -112,13 +115,14 @@ Module ModDec
         lTimerID = 1
         Dim timerMsg As New MSG
         'Set the timer
-        lTimerID = SetTimer(0, 0, mSecs, lTimerID)
+        lTimerID = SetTimer(0, 0, mSecs, mTimerProc)
         ' The loop below ends only when something sets mCancel to True.
         mCancel = False
 
         'Loop until mCancel = True (set in the callback function)
 
         While mCancel = False
+            GetMessage(timerMsg, 0, 0, 0)
             TranslateMessage(timerMsg)
             'The timer will cause messages to be sent 
             'to the callexternal procedure that executes 
@@ -128,6 +132,7 @@ Module ModDec
 
         'Stop and release the system resoure
         KillTimer(0, lTimerID)
+        GC.KeepAlive(mTimerProc)
     End Sub
 
     ''' <summary>
@@ -159,12 +164,12 @@ Module ModDec
         Dim p As Point
     End Structure
     <DllImport("coredll.dll")> _
-    Public Function PeekMessage(ByVal msg As Message1, ByVal hWnd As IntPtr, _
+    Public Function PeekMessage(ByRef msg As Message1, ByVal hWnd As IntPtr, _
     ByVal messageFilterMin As UInteger, ByVal messageFilterMax As UInteger, _
     ByVal flags As UInteger) As Boolean
     End Function
     <DllImport("coredll.dll")> _
-    Public Function GetMessage(ByVal msg As Message1, ByVal hWnd As IntPtr, _
+    Public Function GetMessage(ByRef msg As Message1, ByVal hWnd As IntPtr, _
     ByVal messageFilterMin As UInteger, ByVal messageFilterMax As UInteger) As Boolean
     End Function
     <DllImport("coredll.dll")> _
