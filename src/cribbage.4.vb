@@ -64,6 +64,7 @@ Partial Public Class cribbage
                 ' Index prevcardcount - 1 holds the deal now on screen, so prevcardcount - 2 is
                 ' the one before it; at least two deals must already be stored.
                 cardtxt(ncard) = prevcardtxt(prevcardcount - 2, ncard)
+                cardvalue(ncard) = Get15sValue(cardtxt(ncard))
             Next
             ' The stored hands were sorted when first dealt, so replay goes straight to display.
             GoTo displayhands
@@ -75,6 +76,7 @@ Partial Public Class cribbage
             For pos = 1 To Len(readstr)
                 If Mid(readstr, pos, 1) = " " Then
                     cardtxt(numcards) = workstr
+                    cardvalue(numcards) = Get15sValue(workstr)
                     workstr = ""
                     numcards = numcards + 1
                 Else
@@ -140,7 +142,7 @@ Partial Public Class cribbage
                     Case "10", "J", "Q", "K"
                         cardvalue(ncard) = 10
                     Case Else
-                        cardvalue(ncard) = CInt(randomnumber(ncard))
+                        cardvalue(ncard) = CInt(cardstr)
                 End Select
                 Select Case randomnumber(ncard)
                     Case 1 To 13
@@ -179,6 +181,9 @@ Partial Public Class cribbage
                             sortval(i + 1) = seqval1
                             cardtxt(i) = cardtxt(i + 1)
                             cardtxt(i + 1) = txtval1
+                            seqval2 = cardvalue(i)
+                            cardvalue(i) = cardvalue(i + 1)
+                            cardvalue(i + 1) = seqval2
                         End If
                     Next i
                 Next Position
@@ -231,6 +236,7 @@ displayhands:
             If cCardtxt(ncard) = crib(3) Or cCardtxt(ncard) = crib(4) Then
             Else
                 cCardtxt(cardcount) = cCardtxt(ncard)
+                cCardValue(cardcount) = cCardValue(ncard)
                 cardcount = cardcount + 1
             End If
         Next

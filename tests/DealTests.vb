@@ -15,6 +15,9 @@ Public Class DealTests
             ' The computer's two discards leave its other four cards in cCardtxt(0..3).
             Assert.Contains(crib(3), cards.GetRange(6, 6))
             Assert.Equal(4, Enumerable.Range(0, 4).Count(Function(i) cCardtxt(i) <> "" And cCardtxt(i) <> crib(3) And cCardtxt(i) <> crib(4)))
+            ' Each card's value follows it through the sort and the computer's discard.
+            Assert.Equal(cards.Take(12).Select(Function(c) f.Get15sValue(c)), CType(g.Field("cardvalue"), Integer()).Skip(1).Take(12))
+            Assert.Equal(Enumerable.Range(0, 4).Select(Function(i) f.Get15sValue(cCardtxt(i))), CType(g.Field("cCardValue"), Integer()).Take(4))
         End Using
     End Sub
 

@@ -39,6 +39,7 @@ Public Class MenuTests
             g.Form.mnuReplay.Enabled = True
             g.Form.mnuReplay.PerformClick()
             Assert.Equal({"1S", "2S", "3S", "4S", "5S", "6S", "1H"}, cardtxt.Skip(1).Take(7).ToArray())
+            Assert.Equal({1, 2, 3, 4, 5, 6}, CType(g.Field("cardvalue"), Integer()).Skip(1).Take(6))
             Assert.Equal("1S", g.Form.picPlayerHand(0).Tag)
             Assert.Contains("Previous hand replayed", Game.Log())
         End Using
