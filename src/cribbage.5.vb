@@ -109,10 +109,10 @@ Partial Public Class cribbage
                                     CurrentScore = CurrentScore + 0.25
                                 End If
                                 CurrentScore = CurrentScore + HandScore
-                                ' The pair counts as a fifteen risk when the second characters
-                                ' match, when either card starts with 5, or when the two values
+                                ' The two discards count as a fifteen risk when they are of one
+                                ' rank, when either card starts with 5, or when the two values
                                 ' sum to 15.
-                                If Mid(testhand(1), 2, 1) = Mid(testhand(2), 2, 1) Or _
+                                If getSeqValue(testhand(1)) = getSeqValue(testhand(2)) Or _
                                             Mid(testhand(1), 1, 1) = "5" Or _
                                             Mid(testhand(2), 1, 1) = "5" Then
                                     Fifteens = True
