@@ -167,7 +167,7 @@ Partial Class cribbage
         Me.btnDiscard = New System.Windows.Forms.Button
         Me.btnHint = New System.Windows.Forms.Button
         Me.mnuCrib = New System.Windows.Forms.MainMenu
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.MenuItem
+        Me.mnuGame = New System.Windows.Forms.MenuItem
         Me.mnuNewGame = New System.Windows.Forms.MenuItem
         Me.mnuDuplicate = New System.Windows.Forms.MenuItem
         Me.mnuViewLog = New System.Windows.Forms.MenuItem
@@ -178,7 +178,7 @@ Partial Class cribbage
         Me.mnuLevelBeginner = New System.Windows.Forms.MenuItem
         Me.mnuLevelExpert = New System.Windows.Forms.MenuItem
         Me.mnuExit = New System.Windows.Forms.MenuItem
-        Me.OptionsToolStripMenuItem1 = New System.Windows.Forms.MenuItem
+        Me.mnuOptions = New System.Windows.Forms.MenuItem
         Me.mnuAutoScore = New System.Windows.Forms.MenuItem
         Me.mnuAllowCompOverscore = New System.Windows.Forms.MenuItem
         Me.mnuPlayercanbeMugginsed = New System.Windows.Forms.MenuItem
@@ -188,7 +188,7 @@ Partial Class cribbage
         Me.mnuChangeTextColour = New System.Windows.Forms.MenuItem
         Me.mnuReg = New System.Windows.Forms.MenuItem
         Me.mnuReg1 = New System.Windows.Forms.MenuItem
-        Me.HelpToolStripMenuItem1 = New System.Windows.Forms.MenuItem
+        Me.mnuHelp = New System.Windows.Forms.MenuItem
         Me.mnuHowToPlay = New System.Windows.Forms.MenuItem
         Me.mnuAbout = New System.Windows.Forms.MenuItem
         Me.lblDealer = New System.Windows.Forms.Label
@@ -1429,22 +1429,22 @@ Partial Class cribbage
         '
         'mnuCrib
         '
-        Me.mnuCrib.MenuItems.Add(Me.ToolStripMenuItem1)
-        Me.mnuCrib.MenuItems.Add(Me.OptionsToolStripMenuItem1)
+        Me.mnuCrib.MenuItems.Add(Me.mnuGame)
+        Me.mnuCrib.MenuItems.Add(Me.mnuOptions)
         Me.mnuCrib.MenuItems.Add(Me.mnuReg)
-        Me.mnuCrib.MenuItems.Add(Me.HelpToolStripMenuItem1)
+        Me.mnuCrib.MenuItems.Add(Me.mnuHelp)
         '
-        'ToolStripMenuItem1
+        'mnuGame
         '
-        Me.ToolStripMenuItem1.MenuItems.Add(Me.mnuNewGame)
-        Me.ToolStripMenuItem1.MenuItems.Add(Me.mnuDuplicate)
-        Me.ToolStripMenuItem1.MenuItems.Add(Me.mnuViewLog)
-        Me.ToolStripMenuItem1.MenuItems.Add(Me.mnuGameTally)
-        Me.ToolStripMenuItem1.MenuItems.Add(Me.mnuReplay)
-        Me.ToolStripMenuItem1.MenuItems.Add(Me.mnuChooseHand)
-        Me.ToolStripMenuItem1.MenuItems.Add(Me.mnuLevel)
-        Me.ToolStripMenuItem1.MenuItems.Add(Me.mnuExit)
-        Me.ToolStripMenuItem1.Text = "Game"
+        Me.mnuGame.MenuItems.Add(Me.mnuNewGame)
+        Me.mnuGame.MenuItems.Add(Me.mnuDuplicate)
+        Me.mnuGame.MenuItems.Add(Me.mnuViewLog)
+        Me.mnuGame.MenuItems.Add(Me.mnuGameTally)
+        Me.mnuGame.MenuItems.Add(Me.mnuReplay)
+        Me.mnuGame.MenuItems.Add(Me.mnuChooseHand)
+        Me.mnuGame.MenuItems.Add(Me.mnuLevel)
+        Me.mnuGame.MenuItems.Add(Me.mnuExit)
+        Me.mnuGame.Text = "Game"
         '
         'mnuNewGame
         '
@@ -1489,16 +1489,16 @@ Partial Class cribbage
         '
         Me.mnuExit.Text = "E&xit"
         '
-        'OptionsToolStripMenuItem1
+        'mnuOptions
         '
-        Me.OptionsToolStripMenuItem1.MenuItems.Add(Me.mnuAutoScore)
-        Me.OptionsToolStripMenuItem1.MenuItems.Add(Me.mnuAllowCompOverscore)
-        Me.OptionsToolStripMenuItem1.MenuItems.Add(Me.mnuPlayercanbeMugginsed)
-        Me.OptionsToolStripMenuItem1.MenuItems.Add(Me.mnuPegPoints)
-        Me.OptionsToolStripMenuItem1.MenuItems.Add(Me.mnuEndGameScoring)
-        Me.OptionsToolStripMenuItem1.MenuItems.Add(Me.mnuBackgroundColour)
-        Me.OptionsToolStripMenuItem1.MenuItems.Add(Me.mnuChangeTextColour)
-        Me.OptionsToolStripMenuItem1.Text = "Options"
+        Me.mnuOptions.MenuItems.Add(Me.mnuAutoScore)
+        Me.mnuOptions.MenuItems.Add(Me.mnuAllowCompOverscore)
+        Me.mnuOptions.MenuItems.Add(Me.mnuPlayercanbeMugginsed)
+        Me.mnuOptions.MenuItems.Add(Me.mnuPegPoints)
+        Me.mnuOptions.MenuItems.Add(Me.mnuEndGameScoring)
+        Me.mnuOptions.MenuItems.Add(Me.mnuBackgroundColour)
+        Me.mnuOptions.MenuItems.Add(Me.mnuChangeTextColour)
+        Me.mnuOptions.Text = "Options"
         '
         'mnuAutoScore
         '
@@ -1541,11 +1541,11 @@ Partial Class cribbage
         '
         Me.mnuReg1.Text = "Register..."
         '
-        'HelpToolStripMenuItem1
+        'mnuHelp
         '
-        Me.HelpToolStripMenuItem1.MenuItems.Add(Me.mnuHowToPlay)
-        Me.HelpToolStripMenuItem1.MenuItems.Add(Me.mnuAbout)
-        Me.HelpToolStripMenuItem1.Text = "Help"
+        Me.mnuHelp.MenuItems.Add(Me.mnuHowToPlay)
+        Me.mnuHelp.MenuItems.Add(Me.mnuAbout)
+        Me.mnuHelp.Text = "Help"
         '
         'mnuHowToPlay
         '

@@ -9,7 +9,7 @@ Partial Public Class cribbage
     ''' <summary>
     ''' Opens the hand-choosing window and gives it the current background and text colours.
     ''' </summary>
-    Private Sub ChooseHandToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuChooseHand.Click
+    Private Sub mnuChooseHand_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuChooseHand.Click
         frmChooseCards.Show()
         frmChooseCards.BackColor = BackgroundColour
         ChangeTextColour(frmChooseCards, TextColour)

@@ -9,7 +9,7 @@ Partial Public Class cribbage
     ''' <summary>
     ''' Runs only once either score passes 120, since 121 wins. It loads totals from crbgames.crb
     ''' and the stake settings from scoring.ini, and fills in frmGameOver. After the dialog closes
-    ''' it saves the totals and restarts through frmCrib_Load.
+    ''' it saves the totals and restarts through cribbage_Load.
     ''' </summary>
     Public Sub SeeIFGameOver()
         Dim CGame As Integer
@@ -273,7 +273,7 @@ Partial Public Class cribbage
             ' e is never assigned, so Nothing is passed on.
             frmGameOver.ShowDialog()
             btnResponseOK = True
-            frmCrib_Load("", e)
+            cribbage_Load("", e)
 
         End If
     End Sub

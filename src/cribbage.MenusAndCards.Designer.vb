@@ -2,7 +2,7 @@ Partial Class cribbage
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents mnuCrib As System.Windows.Forms.MainMenu
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuGame As System.Windows.Forms.MenuItem
     Friend WithEvents mnuNewGame As System.Windows.Forms.MenuItem
     Friend WithEvents mnuDuplicate As System.Windows.Forms.MenuItem
     Friend WithEvents mnuViewLog As System.Windows.Forms.MenuItem
@@ -11,12 +11,12 @@ Partial Class cribbage
     Friend WithEvents mnuChooseHand As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLevel As System.Windows.Forms.MenuItem
     Friend WithEvents mnuExit As System.Windows.Forms.MenuItem
-    Friend WithEvents OptionsToolStripMenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuOptions As System.Windows.Forms.MenuItem
     Friend WithEvents mnuAutoScore As System.Windows.Forms.MenuItem
     Friend WithEvents mnuEndGameScoring As System.Windows.Forms.MenuItem
     Friend WithEvents mnuBackgroundColour As System.Windows.Forms.MenuItem
     Friend WithEvents mnuChangeTextColour As System.Windows.Forms.MenuItem
-    Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuHelp As System.Windows.Forms.MenuItem
     Friend WithEvents mnuHowToPlay As System.Windows.Forms.MenuItem
     Friend WithEvents mnuAbout As System.Windows.Forms.MenuItem
     Friend WithEvents mnuAllowCompOverscore As System.Windows.Forms.MenuItem

@@ -72,7 +72,7 @@ Partial Public Class cribbage
         ' As at a game's end, GameOver stops the old hand's code that waits for OK.
         GameOver = True
         btnResponseOK = True
-        frmCrib_Load(sender, e)
+        cribbage_Load(sender, e)
     End Sub
 
     Private Sub mnuReplay_Click(sender As System.Object, e As System.EventArgs) Handles mnuReplay.Click

@@ -158,7 +158,7 @@ Partial Public Class cribbage
 
     End Sub
 
-    Private Sub frmCrib_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub cribbage_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim j As Integer
 
@@ -461,7 +461,7 @@ Partial Public Class cribbage
 
     End Sub
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblPlayerMsg.Click
+    Private Sub lblPlayerMsg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblPlayerMsg.Click
 
     End Sub
 
