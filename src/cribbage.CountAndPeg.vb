@@ -89,29 +89,29 @@ Partial Public Class cribbage
             scorehand(cardValues)
 
             If ftscore > 0 Then
-                th = "Fifteen for " & ftscore & " " & Chr(10)
+                th = "Fifteen for " & ftscore & " " & vbLf
             End If
             If sqscore > 0 Then
-                th = th & "Sequence for " & sqscore & Chr(10)
+                th = th & "Sequence for " & sqscore & vbLf
             End If
             If smscore > 0 Then
                 ' Each pair is worth 2, so 6 is three of a kind and 12 is four. Two separate pairs
                 ' give 4 and fall to the Case Else text.
                 Select Case smscore
                     Case 6 'pair royal
-                        th = th & "Pair royal for " & smscore & Chr(10)
+                        th = th & "Pair royal for " & smscore & vbLf
                     Case 12 'double pair royal
-                        th = th & "Double pair royal for " & smscore & Chr(10)
+                        th = th & "Double pair royal for " & smscore & vbLf
                     Case Else 'pair
-                        th = th & "Pair for " & smscore & Chr(10)
+                        th = th & "Pair for " & smscore & vbLf
                 End Select
 
             End If
             If vstarter = 1 Then
                 If globknob > "" Then	'Is hand has knob
-                    th = th & "One for his " & globknob & Chr(10)
+                    th = th & "One for his " & globknob & vbLf
                 Else
-                    th = th & "One for his Nibs" & Chr(10)
+                    th = th & "One for his Nibs" & vbLf
                 End If
                 vcardval = vcardval + 1
             End If
@@ -119,12 +119,12 @@ Partial Public Class cribbage
             ' outside the crib.
             If mixedSuits = False Then	'has a flush
                 If Strings.Right(cardNames(1), 1) = Strings.Right(cardtxt(13), 1) Then	'First card and starter card same suit (5)
-                    th = th & "Flush for 5" & Chr(10)
+                    th = th & "Flush for 5" & vbLf
                     vcardval = vcardval + 5
                 Else
                     'hand isn't crib
                     If hand <> "Crib" Then
-                        th = th & "Flush for 4" & Chr(10)
+                        th = th & "Flush for 4" & vbLf
                         vcardval = vcardval + 4
                     End If
                 End If

@@ -48,8 +48,8 @@ Partial Public Class cribbage
                 picCrib.Top = playerpicCribTop
                 pscore = 0
                 cscore = 0
-                txtpscore.Text = CStr(0)
-                txtcscore.Text = CStr(0)
+                txtpscore.Text = "0"
+                txtcscore.Text = "0"
                 ClearPegs()
                 picDeck.Visible = False
                 lblScore.Visible = True

@@ -36,7 +36,7 @@ Partial Class cribbage
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents mnuReg As System.Windows.Forms.MenuItem
     Friend WithEvents mnuReg1 As System.Windows.Forms.MenuItem
-    Friend WithEvents ColorDialog1 As System.Windows.Forms.CommonDialog
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
     Friend WithEvents mnuReg2 As System.Windows.Forms.MenuItem
     Friend WithEvents PictureBox1D As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox2D As System.Windows.Forms.PictureBox

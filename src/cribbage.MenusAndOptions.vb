@@ -140,7 +140,7 @@ Partial Public Class cribbage
     Private Sub mnuBackgroundColour_Click(sender As System.Object, e As System.EventArgs) Handles mnuBackgroundColour.Click
         ColorDialog1 = New ColorDialog
         If ColorDialog1.ShowDialog() = DialogResult.OK Then
-            BackgroundColour = DirectCast(ColorDialog1, ColorDialog).Color
+            BackgroundColour = ColorDialog1.Color
             ChangeBackgroundColour()
             SaveOptions()
         End If
@@ -149,7 +149,7 @@ Partial Public Class cribbage
     Private Sub mnuChangeTextColour_Click(sender As System.Object, e As System.EventArgs) Handles mnuChangeTextColour.Click
         ColorDialog1 = New ColorDialog
         If ColorDialog1.ShowDialog() = DialogResult.OK Then
-            TextColour = DirectCast(ColorDialog1, ColorDialog).Color
+            TextColour = ColorDialog1.Color
             ChangeTextColour(Me, TextColour)
             SaveOptions()
         End If

@@ -108,13 +108,13 @@ Partial Public Class cribbage
 
         ' This happens about one time in three, and only when overscoring is enabled and the
         ' message starts with "Fifteen for ".
-        If Microsoft.VisualBasic.Left(CStr(msgboxtxt), 12) = "Fifteen for " And Rnd() > 0.67 And mnuAllowCompOverscore.Checked = True Then
+        If Strings.Left(msgboxtxt, 12) = "Fifteen for " And Rnd() > 0.67 And mnuAllowCompOverscore.Checked = True Then
 
             cOverscore = cActualScore + 2
 
             ' Replaces exactly the two characters after the 12-character prefix with ftscore+2.
             ' This assumes the old number is two characters wide.
-            msgboxtxt = Microsoft.VisualBasic.Left(CStr(msgboxtxt), 12) + CStr(ftscore + 2) + Microsoft.VisualBasic.Right(CStr(msgboxtxt), Len(msgboxtxt) - 14)
+            msgboxtxt = Strings.Left(msgboxtxt, 12) + CStr(ftscore + 2) + Strings.Right(msgboxtxt, Len(msgboxtxt) - 14)
 
 
             If HandType = "crib" Then
@@ -157,7 +157,7 @@ Partial Public Class cribbage
             If HandType = "crib" Then
                 lblMsg.Text = "How many points in the " & HandType & "?"
             Else
-                lblMsg.Text = CStr("How many points in the ") + CStr(HandType) + CStr(" hand?")
+                lblMsg.Text = "How many points in the " + CStr(HandType) + " hand?"
 
             End If
 
@@ -170,20 +170,20 @@ Partial Public Class cribbage
             If PlayerScore = cActualScore Then
                 pscore = pscore + Math.Abs(PlayerScore - cOverscore)
 
-                cscore = CInt(cscore + cActualScore)
+                cscore = cscore + cActualScore
 
 
-                CustMsgBox("You score " + CStr(Math.Abs(PlayerScore - cOverscore)) + " points" + Chr(10) + "Computer scores " + CStr(cActualScore) + " points" + Chr(10), "Correct Muggins call!")
+                CustMsgBox("You score " + CStr(Math.Abs(PlayerScore - cOverscore)) + " points" + vbLf + "Computer scores " + CStr(cActualScore) + " points" + vbLf, "Correct Muggins call!")
 
             Else
                 If cOverscore <> cActualScore Then
 
-                    CustMsgBox("You were correct to Muggins the computer" + Chr(10) + "but you got the score wrong." + Chr(10) + "Computer scores " + CStr(cActualScore) + " points" + Chr(10) + " and an extra 2 points for the false claim." + Chr(10), "Correct Muggins call but wrong score entered")
+                    CustMsgBox("You were correct to Muggins the computer" + vbLf + "but you got the score wrong." + vbLf + "Computer scores " + CStr(cActualScore) + " points" + vbLf + " and an extra 2 points for the false claim." + vbLf, "Correct Muggins call but wrong score entered")
                     If GameOver = True Then Exit Sub
                     cscore = cscore + cActualScore + 2
                 Else
 
-                    CustMsgBox("Computer scores declared " + CStr(cOverscore) + " points" + Chr(10) + " and an extra 2 points for the insult!" + Chr(10), "Incorrect Muggins call!")
+                    CustMsgBox("Computer scores declared " + CStr(cOverscore) + " points" + vbLf + " and an extra 2 points for the insult!" + vbLf, "Incorrect Muggins call!")
                     If GameOver = True Then Exit Sub
 
                     cscore = cscore + cOverscore + 2
@@ -196,11 +196,11 @@ Partial Public Class cribbage
 
         End If
 
-        txtcscore.Text = CStr(cscore)
+        txtcscore.Text = cscore
 
         peg("C")
 
-        txtpscore.Text = CStr(pscore)
+        txtpscore.Text = pscore
 
         peg("P")
 
@@ -246,7 +246,7 @@ Partial Public Class cribbage
         ' When both scores are zero, returns 0 without showing the input. The wait below also ends
         ' if both scores become zero.
         If cscore = 0 And pscore = 0 Then
-            txtInput.Text = CStr(0)
+            txtInput.Text = "0"
             Return 0
         End If
 
@@ -305,7 +305,7 @@ Partial Public Class cribbage
 
             pscore = pscore + pActualScore
 
-            txtpscore.Text = CStr(pscore)
+            txtpscore.Text = pscore
 
             peg("P")
 
@@ -335,7 +335,7 @@ Partial Public Class cribbage
 
         If GameOver = True Then Exit Sub
 
-        lblMsg.Text = CStr("How many points in ") + CStr(HandType) + CStr("?")
+        lblMsg.Text = "How many points in " + CStr(HandType) + "?"
 
         PlayerScore = PlayersResponse("Hand")
         If GameOver = True Then Exit Sub
@@ -364,7 +364,7 @@ Partial Public Class cribbage
                 If HandType = "the crib" Then
                     ' Compares the last character of the four card tags, which this check treats
                     ' as the suit.
-                    If Microsoft.VisualBasic.Right(CStr(picPlayersPlay(0).Tag), 1) = Microsoft.VisualBasic.Right(CStr(picPlayersPlay(1).Tag), 1) And Microsoft.VisualBasic.Right(CStr(picPlayersPlay(1).Tag), 1) = Microsoft.VisualBasic.Right(CStr(picPlayersPlay(2).Tag), 1) And Microsoft.VisualBasic.Right(CStr(picPlayersPlay(2).Tag), 1) = Microsoft.VisualBasic.Right(CStr(picPlayersPlay(3).Tag), 1) Then
+                    If Strings.Right(picPlayersPlay(0).Tag, 1) = Strings.Right(picPlayersPlay(1).Tag, 1) And Strings.Right(picPlayersPlay(1).Tag, 1) = Strings.Right(picPlayersPlay(2).Tag, 1) And Strings.Right(picPlayersPlay(2).Tag, 1) = Strings.Right(picPlayersPlay(3).Tag, 1) Then
                         msgboxtxt = msgboxtxt & "NB: Please note that a four card flush" & vbLf & " cannot be scored in the crib." & vbLf
 
                     End If
@@ -382,7 +382,7 @@ Partial Public Class cribbage
                     CustMsgBox(msgboxtxt & " Muggins! I score " & Abs(PlayerScore - pActualScore) & " points" & vbLf, msgboxtitle)
                 End If
                 If GameOver = True Then Exit Sub
-                cscore = CInt(cscore + Abs(PlayerScore - pActualScore))
+                cscore = cscore + Abs(PlayerScore - pActualScore)
 
             Else
 
@@ -397,11 +397,11 @@ Partial Public Class cribbage
             End If
         End If
 
-        txtpscore.Text = CStr(pscore)
+        txtpscore.Text = pscore
 
         peg("P")
 
-        txtcscore.Text = CStr(cscore)
+        txtcscore.Text = cscore
 
         peg("C")
 

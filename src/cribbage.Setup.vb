@@ -248,9 +248,9 @@ Partial Public Class cribbage
         txtpscore.Visible = False
         ' The score boxes and the cscore/pscore variables are both reset to zero so they agree
         ' when play starts.
-        txtpscore.Text = CStr(0)
+        txtpscore.Text = "0"
         txtcscore.Visible = False
-        txtcscore.Text = CStr(0)
+        txtcscore.Text = "0"
         cscore = 0
         pscore = 0
 
@@ -261,7 +261,7 @@ Partial Public Class cribbage
         lblCount.Visible = False
         txtPlayCount.Visible = False
         ' The play count text starts at 0 along with a hidden count display.
-        txtPlayCount.Text = CStr(0)
+        txtPlayCount.Text = "0"
 
         lblYou.Visible = False
         lblComputer.Visible = False
