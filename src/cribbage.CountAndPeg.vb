@@ -7,7 +7,6 @@ Partial Public Class cribbage
     ''' leaves firstCard and idx empty.
     ''' </summary>
     Function DetermineScore(ByVal hand) As Object
-        Dim highcard
         Dim starter As String
         Dim th
         Dim firstCard
@@ -57,7 +56,6 @@ Partial Public Class cribbage
                 If hand <> "Crib" And (cardtxt(cardNo) = crib(1) Or cardtxt(cardNo) = crib(2) Or cardtxt(cardNo) = crib(3) Or cardtxt(cardNo) = crib(4)) Then
                 Else
                     starter = cardtxt(cardNo)
-                    highcard = cardtxt(cardNo)
                     displayCard(picPlayersPlay(shownCount), starter)
                     picPlayersPlay(shownCount).Visible = True
                     ' Incremented before the arrays are filled, so cardValues and cardNames are

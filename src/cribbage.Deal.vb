@@ -2,16 +2,13 @@ Option Explicit On
 Option Strict Off
 Partial Public Class cribbage
     Inherits System.Windows.Forms.Form
-#Region "Windows Form Designer generated code "
-
-#End Region
 
     Public Sub DealCards()
         Dim ncard, cardnotused As Integer
         Dim cardcount As Integer
         Dim cardstr As String
         Dim seqval1, seqval2 As Object
-        Dim txtval1, txtval2 As Object
+        Dim txtval1 As Object
 
         mnuNewGame.Enabled = True
         mnuChooseHand.Enabled = True
@@ -21,13 +18,9 @@ Partial Public Class cribbage
         Static randomnumber(13) As Single
         Static seqval(6) As Object
         Static seqtxt(6) As Object
-        Static cCards(6) As Object
-        Static cCardsVal(6) As Object
         Dim piccount As Integer
         Dim jcount As Object
         Dim endPos As Integer
-        Dim pcards(6) As String
-        Dim cardsVal(6) As Integer
         Static sortval(12) As Object
         Dim j As Object
         Dim Position, i As Integer
@@ -57,8 +50,8 @@ Partial Public Class cribbage
         workstr = ""
         numcards = 1
 
-        If mnuReplay.Checked() = True Then
-            mnuReplay.Checked() = False
+        If mnuReplay.Checked = True Then
+            mnuReplay.Checked = False
             writetolog("Previous hand replayed")
             For ncard = 1 To 13
                 ' Index prevcardcount - 1 holds the deal now on screen, so prevcardcount - 2 is
@@ -69,7 +62,7 @@ Partial Public Class cribbage
             ' The stored hands were sorted when first dealt, so replay goes straight to display.
             GoTo displayhands
         End If
-        If mnuDuplicate.Checked() = True Then
+        If mnuDuplicate.Checked = True Then
             readstr = sr_dupl.ReadLine()
             ' Each card is stored only when a space follows it, so a line needs a trailing space
             ' or its last card is dropped; cards fill cardtxt from index 1.
@@ -200,10 +193,7 @@ displayhands:
 
         handtxt = "Your Hand"
         For ncard = 1 To 6
-            pcards(ncard) = cardtxt(ncard)
-
             txtval1 = cardtxt(ncard)
-            cardsVal(ncard) = cardvalue(ncard)
             handtxt = handtxt & " " & cardtxt(ncard)
             displayCard(picPlayerHand(ncard - 1), txtval1)
             picPlayerHand(ncard - 1).Visible = True

@@ -7,7 +7,7 @@ Partial Public Class cribbage
         Static allhands(5) As Object
         Static selectedhand(2) As Object
         Static playedhand(6) As Object
-        Dim icounter, i, icounter1, icounter2, JPresent, CurrentScore, RankCount, HandScore, maxhas, handstart, handend, Cardadded, Fifteens, HighFif As Object
+        Dim i, icounter1, icounter2, JPresent, CurrentScore, RankCount, HandScore, maxhas, handstart, handend, Cardadded, Fifteens As Object
         Dim n As Object
         maxhas = 0
         If hand = "Player" Then
@@ -27,8 +27,8 @@ Partial Public Class cribbage
                 crib(3) = cardtxt(11)
                 crib(4) = cardtxt(12)
                 strDealer = lblDealer.Text
-                writetolog((strDealer))
-                writetolog(("Computer discarded ") & cardtxt(11) & " " & cardtxt(12))
+                writetolog(strDealer)
+                writetolog("Computer discarded " & cardtxt(11) & " " & cardtxt(12))
                 Exit Sub
             End If
             'eval computer hand
@@ -43,9 +43,7 @@ Partial Public Class cribbage
         ' Every pair of the six cards is tried once, which makes fifteen pairs, from slots 1 and 2
         ' through slots 5 and 6.
         For icounter1 = handstart To handend - 1
-            icounter = icounter1 + 1
-            For icounter2 = icounter To handend
-                icounter = icounter + 1
+            For icounter2 = icounter1 + 1 To handend
                 testhand(1) = cardtxt(icounter1)
                 testhand(2) = cardtxt(icounter2)
 
@@ -137,7 +135,6 @@ Partial Public Class cribbage
                                 ' calls.
                                 If CurrentScore >= maxhas Then
                                     maxhas = CurrentScore
-                                    HighFif = Fifteens
                                     selectedhand(1) = testhand(1)
                                     selectedhand(2) = testhand(2)
                                 End If
@@ -155,8 +152,8 @@ Partial Public Class cribbage
             crib(3) = selectedhand(1)
             crib(4) = selectedhand(2)
             strDealer = lblDealer.Text
-            writetolog((strDealer))
-            writetolog(("Computer discarded ") & selectedhand(1) & " " & selectedhand(2))
+            writetolog(strDealer)
+            writetolog("Computer discarded " & selectedhand(1) & " " & selectedhand(2))
         End If
     End Sub
     Public Function Get15sValue(ByVal gtcardtxt) As Int32

@@ -1,8 +1,4 @@
-Imports System.Console
 Imports System.IO
-Imports System.Media
-Imports Microsoft.Win32
-Imports System.Threading.Thread
 Partial Public Class cribbage
     Inherits System.Windows.Forms.Form
 

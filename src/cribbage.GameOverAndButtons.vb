@@ -20,11 +20,9 @@ Partial Public Class cribbage
         Dim dskunkgames As Object
         Dim eachpoint As Object
         Dim chkcurrency As Object
-        Dim currency As Object
         Dim strpenny As Object
         Dim sr As StreamReader
         Dim sw As StreamWriter
-        Dim i As Object
         Dim file As String
         Dim line As Object
         Dim Pennies As Object

@@ -408,8 +408,4 @@ Partial Public Class cribbage
     End Sub
 
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
 End Class

@@ -11,12 +11,9 @@ Partial Public Class cribbage
     Public Sub picPlayerHand_Click(ByVal Index As Integer)
 
         Dim j As Object          'Loop counters
-        Dim k As Integer
         Dim p As Integer
         Dim i As Object
         Dim x, ctr As Object
-        Dim seqcount As Integer
-        Dim hold As Object
         Dim PlayerPoints As Integer
         Dim ComputerPoints As Integer
         Dim OKtoContinue As Object = False        'Boolean to indicate computer can move to next phase
@@ -308,8 +305,7 @@ Partial Public Class cribbage
                                 ' of entries, and any positive result is added as points.
                                 RevSeq(p) = getSeqValue(PlayCard(p))
                             Next
-                            hold = x
-                            ctr = DeterminePlaySequence(RevSeq, hold)
+                            ctr = DeterminePlaySequence(RevSeq, x)
                             If ctr > 0 Then
                                 'Sequence of three
                                 pscore = pscore + ctr

@@ -228,8 +228,8 @@ Partial Public Class cribbage
             picComputersPlay(j).Tag = ""
 
         Next j
-        ' 39 - 26 is 13, so this clears cardtxt(1) through cardtxt(13). cardtxt(0) is not touched.
-        For j = 1 To 39 - 26
+        ' This clears cardtxt(1) through cardtxt(13). cardtxt(0) is not touched.
+        For j = 1 To 13
             cardtxt(j) = ""
         Next j
 
