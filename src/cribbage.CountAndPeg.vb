@@ -4,20 +4,20 @@ Partial Public Class cribbage
     ''' <summary>
     ''' Scores "Player", "Computer" or "Crib", builds the score lines in msgboxtxt and the title in
     ''' msgboxtitle, and returns the total. It returns 0 once GameOver is True. Any other hand name
-    ''' leaves firstCard and idx empty.
+    ''' leaves firstCard and lastCard empty.
     ''' </summary>
     Function DetermineScore(ByVal hand) As Object
-        Dim starter As String
-        Dim th
+        Dim card As String
+        Dim scoreText
         Dim firstCard
-        Dim idx
+        Dim lastCard
         Dim total As Object
         Dim title
         Dim cardNo
         Dim shownCount
         Dim mixedSuits
-        Dim vcardval
-        Dim vstarter
+        Dim extraPoints
+        Dim hasNibs
         DetermineScore = 0
         If GameOver = True Then
             'Do Nothing
@@ -31,15 +31,15 @@ Partial Public Class cribbage
             If hand = "Player" Then
                 title = "Player's hand: "
                 firstCard = 1
-                idx = 6
+                lastCard = 6
             ElseIf hand = "Computer" Then
                 title = "Computer's hand: "
                 firstCard = 7
-                idx = 12
+                lastCard = 12
             ElseIf hand = "Crib" Then
                 title = "Crib: "
                 firstCard = 1
-                idx = 4
+                lastCard = 4
                 ' This overwrites cardtxt slots 1 to 4, so the player's hand must be scored before
                 ' the crib.
                 For cardNo = 1 To 4
@@ -50,19 +50,19 @@ Partial Public Class cribbage
 
             shownCount = 0
             mixedSuits = False
-            For cardNo = firstCard To idx
+            For cardNo = firstCard To lastCard
                 ' In the six dealt cards, those that went to the crib are skipped, which leaves
                 ' four. The crib itself skips nothing.
                 If hand <> "Crib" And (cardtxt(cardNo) = crib(1) Or cardtxt(cardNo) = crib(2) Or cardtxt(cardNo) = crib(3) Or cardtxt(cardNo) = crib(4)) Then
                 Else
-                    starter = cardtxt(cardNo)
-                    displayCard(picPlayersPlay(shownCount), starter)
+                    card = cardtxt(cardNo)
+                    displayCard(picPlayersPlay(shownCount), card)
                     picPlayersPlay(shownCount).Visible = True
                     ' Incremented before the arrays are filled, so cardValues and cardNames are
                     ' 1-based while picPlayersPlay is 0-based.
                     shownCount = shownCount + 1
-                    cardValues(shownCount) = getSeqValue(starter)
-                    cardNames(shownCount) = starter
+                    cardValues(shownCount) = getSeqValue(card)
+                    cardNames(shownCount) = card
                     If shownCount > 1 Then
                         ' The last character is the suit. Only the hand or crib cards are compared
                         ' here, each against the one before it.
@@ -73,64 +73,63 @@ Partial Public Class cribbage
 
                     ' A Jack matching the starter's suit (cardtxt(13)) earns one point.
                     If Mid(cardtxt(cardNo), 1, 1) = "J" And Strings.Right(cardtxt(cardNo), 1) = Strings.Right(cardtxt(13), 1) Then
-                        vstarter = 1
+                        hasNibs = 1
                     End If
                 End If
             Next cardNo
 
-            starter = cardtxt(13)
+            card = cardtxt(13)
             ' The starter fills slot 5 so the five-card scoring sees it.
-            cardValues(5) = getSeqValue(starter)
+            cardValues(5) = getSeqValue(card)
             'Tag along  the starter (the 5th card) (up-card or crib up-card)
-            starter = cardValues(1)
             ' ftscore, sqscore and smscore are read below, but this method never sets them itself.
             scorehand(cardValues)
 
             If ftscore > 0 Then
-                th = "Fifteen for " & ftscore & " " & vbLf
+                scoreText = "Fifteen for " & ftscore & " " & vbLf
             End If
             If sqscore > 0 Then
-                th = th & "Sequence for " & sqscore & vbLf
+                scoreText = scoreText & "Sequence for " & sqscore & vbLf
             End If
             If smscore > 0 Then
                 ' Each pair is worth 2, so 6 is three of a kind and 12 is four. Two separate pairs
                 ' give 4 and fall to the Case Else text.
                 Select Case smscore
                     Case 6 'pair royal
-                        th = th & "Pair royal for " & smscore & vbLf
+                        scoreText = scoreText & "Pair royal for " & smscore & vbLf
                     Case 12 'double pair royal
-                        th = th & "Double pair royal for " & smscore & vbLf
+                        scoreText = scoreText & "Double pair royal for " & smscore & vbLf
                     Case Else 'pair
-                        th = th & "Pair for " & smscore & vbLf
+                        scoreText = scoreText & "Pair for " & smscore & vbLf
                 End Select
 
             End If
-            If vstarter = 1 Then
+            If hasNibs = 1 Then
                 If globknob > "" Then	'Is hand has knob
-                    th = th & "One for his " & globknob & vbLf
+                    scoreText = scoreText & "One for his " & globknob & vbLf
                 Else
-                    th = th & "One for his Nibs" & vbLf
+                    scoreText = scoreText & "One for his Nibs" & vbLf
                 End If
-                vcardval = vcardval + 1
+                extraPoints = extraPoints + 1
             End If
             ' If the starter also matches, the flush is worth 5. A four-card flush counts only
             ' outside the crib.
             If mixedSuits = False Then	'has a flush
                 If Strings.Right(cardNames(1), 1) = Strings.Right(cardtxt(13), 1) Then	'First card and starter card same suit (5)
-                    th = th & "Flush for 5" & vbLf
-                    vcardval = vcardval + 5
+                    scoreText = scoreText & "Flush for 5" & vbLf
+                    extraPoints = extraPoints + 5
                 Else
                     'hand isn't crib
                     If hand <> "Crib" Then
-                        th = th & "Flush for 4" & vbLf
-                        vcardval = vcardval + 4
+                        scoreText = scoreText & "Flush for 4" & vbLf
+                        extraPoints = extraPoints + 4
                     End If
                 End If
             End If
 
             ' Example: fifteens 4, run 3, pair 2 and nobs 1 give 10.
-            total = vcardval + ftscore + sqscore + smscore
-            msgboxtxt = th
+            total = extraPoints + ftscore + sqscore + smscore
+            msgboxtxt = scoreText
             If total = 1 Then
                 msgboxtitle = title & total & ""
             Else

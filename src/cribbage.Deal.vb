@@ -4,7 +4,7 @@ Partial Public Class cribbage
     Inherits System.Windows.Forms.Form
 
     Public Sub DealCards()
-        Dim ncard, cardnotused As Integer
+        Dim ncard, matches As Integer
         Dim cardcount As Integer
         Dim cardstr As String
         Dim seqval1, seqval2 As Object
@@ -18,8 +18,8 @@ Partial Public Class cribbage
         Static randomnumber(13) As Single
         Static seqval(6) As Object
         Static seqtxt(6) As Object
-        Dim piccount As Integer
-        Dim jcount As Object
+        Dim rank As Integer
+        Dim startPos As Object
         Dim endPos As Integer
         Static sortval(12) As Object
         Dim j As Object
@@ -80,17 +80,17 @@ Partial Public Class cribbage
             Randomize()
             For cardcount = 1 To 13
                 randomnumber(cardcount) = Int(Rnd() * 52) + 1
-                cardnotused = 0
+                matches = 0
                 ' The count includes the card itself, so 1 means no earlier draw matched and all
                 ' 13 cards stay distinct.
-                Do Until cardnotused = 1
-                    cardnotused = 0
+                Do Until matches = 1
+                    matches = 0
                     For ncard = 1 To cardcount
                         If randomnumber(cardcount) = randomnumber(ncard) Then
-                            cardnotused = cardnotused + 1
+                            matches = matches + 1
                         End If
                     Next
-                    If cardnotused > 1 Then
+                    If matches > 1 Then
                         randomnumber(cardcount) = Int(Rnd() * 52) + 1
                     End If
                 Loop
@@ -112,14 +112,14 @@ Partial Public Class cribbage
                     Case 1 To 10
                         cardstr = Str(randomnumber(ncard))
                     Case 14 To 23
-                        piccount = randomnumber(ncard) - 13
-                        cardstr = Str(piccount)
+                        rank = randomnumber(ncard) - 13
+                        cardstr = Str(rank)
                     Case 27 To 36
-                        piccount = randomnumber(ncard) - 26
-                        cardstr = Str(piccount)
+                        rank = randomnumber(ncard) - 26
+                        cardstr = Str(rank)
                     Case 40 To 49
-                        piccount = randomnumber(ncard) - 39
-                        cardstr = Str(piccount)
+                        rank = randomnumber(ncard) - 39
+                        cardstr = Str(rank)
                     Case 11, 24, 37, 50
                         cardstr = "J"
                     Case 12, 25, 38, 51
@@ -154,19 +154,19 @@ Partial Public Class cribbage
             ' suit; card 13 is left unsorted.
             For j = 1 To 2
                 If j = 1 Then
-                    jcount = 1
+                    startPos = 1
                     endPos = 6
                 Else
-                    jcount = 7
+                    startPos = 7
                     endPos = 12
                 End If
-                For Position = jcount To endPos
+                For Position = startPos To endPos
                     txtval1 = cardtxt(Position)
                     sortval(Position) = getSeqValue(txtval1)
 
                 Next
-                For Position = jcount To endPos
-                    For i = jcount To endPos - 1
+                For Position = startPos To endPos
+                    For i = startPos To endPos - 1
                         If sortval(i) > sortval(i + 1) Then
                             seqval1 = sortval(i)
                             txtval1 = cardtxt(i)

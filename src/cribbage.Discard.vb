@@ -7,9 +7,9 @@ Partial Public Class cribbage
         Static allhands(5) As Object
         Static selectedhand(2) As Object
         Static playedhand(6) As Object
-        Dim i, icounter1, icounter2, JPresent, CurrentScore, RankCount, HandScore, maxhas, handstart, handend, Cardadded, Fifteens As Object
+        Dim i, icounter1, icounter2, CutRank, CurrentScore, KeptCount, HandScore, BestScore, handstart, handend, Cardadded, Fifteens As Object
         Dim n As Object
-        maxhas = 0
+        BestScore = 0
         If hand = "Player" Then
             'eval player hand
             handstart = 1
@@ -47,24 +47,24 @@ Partial Public Class cribbage
                 testhand(1) = cardtxt(icounter1)
                 testhand(2) = cardtxt(icounter2)
 
-                RankCount = 0
+                KeptCount = 0
                 For i = handstart To handend
                     If cardtxt(i) = testhand(1) Or cardtxt(i) = testhand(2) Then
                     Else
-                        RankCount = RankCount + 1
-                        allhands(RankCount) = cardtxt(i)
-                        handcardval(RankCount) = getSeqValue(allhands(RankCount))
+                        KeptCount = KeptCount + 1
+                        allhands(KeptCount) = cardtxt(i)
+                        handcardval(KeptCount) = getSeqValue(allhands(KeptCount))
                         ' Scoring runs only at the fourth kept card, which needs exactly two of
                         ' the six cards to match the pair by text.
-                        If RankCount = 4 Then
-                            Dim hasseq, hasacut
-                            hasseq = False
-                            hasacut = False
+                        If KeptCount = 4 Then
+                            Dim mixedSuits, hasJack
+                            mixedSuits = False
+                            hasJack = False
                             For n = 1 To 4
                                 If n > 1 Then
-                                    If Strings.Right(allhands(n), 1) <> Strings.Right(allhands(n - 1), 1) Then hasseq = True
+                                    If Strings.Right(allhands(n), 1) <> Strings.Right(allhands(n - 1), 1) Then mixedSuits = True
                                 End If
-                                If Mid(allhands(n), 1, 1) = "J" Then hasacut = True
+                                If Mid(allhands(n), 1, 1) = "J" Then hasJack = True
                             Next
                             ' Score the four kept cards first with 99 in the cut slot. Each cut
                             ' below is measured against this baseline.
@@ -79,15 +79,15 @@ Partial Public Class cribbage
                             firstSQscore = sqscore
                             firstSMscore = smscore
                             HandScore = ftscore + smscore + sqscore
-                            For JPresent = 1 To 13 'check all cards for potential hand
-                                handcardval(5) = JPresent
+                            For CutRank = 1 To 13 'check all cards for potential hand
+                                handcardval(5) = CutRank
                                 For n = 1 To 5
                                     playedhand(n) = handcardval(n)
                                 Next n
                                 scorehand(playedhand)
                                 CurrentScore = 0
                                 If ftscore > 0 Then
-                                    If JPresent >= 10 Then
+                                    If CutRank >= 10 Then
                                         ' A cut of ten or higher weighs the fifteens gain four
                                         ' times as heavily as a lower cut. Only the gain over the
                                         ' baseline score counts.
@@ -100,10 +100,10 @@ Partial Public Class cribbage
                                 CurrentScore = CurrentScore + (0.08695652173913043 * (sqscore - firstSQscore))
                                 ' This bonus is added only when all four kept cards end in the
                                 ' same character.
-                                If hasseq = False Then
+                                If mixedSuits = False Then
                                     CurrentScore = CurrentScore + 0.9782608695652174
                                 End If
-                                If hasacut = True Then 'set up the hand for J peg
+                                If hasJack = True Then 'set up the hand for J peg
                                     CurrentScore = CurrentScore + 0.25
                                 End If
                                 CurrentScore = CurrentScore + HandScore
@@ -133,12 +133,12 @@ Partial Public Class cribbage
                                 ' later one. The selection changes only on a score of zero or
                                 ' more, and the Static arrays keep their values from earlier
                                 ' calls.
-                                If CurrentScore >= maxhas Then
-                                    maxhas = CurrentScore
+                                If CurrentScore >= BestScore Then
+                                    BestScore = CurrentScore
                                     selectedhand(1) = testhand(1)
                                     selectedhand(2) = testhand(2)
                                 End If
-                            Next JPresent
+                            Next CutRank
                         End If
                     End If
                 Next i
@@ -157,22 +157,22 @@ Partial Public Class cribbage
         End If
     End Sub
     Public Function Get15sValue(ByVal gtcardtxt) As Int32
-        Dim Get15s As Object
-        Get15s = gtcardtxt
+        Dim cardval As Object
+        cardval = gtcardtxt
         ' "10" is the only two-character rank, and its first character alone would read as 1, so
         ' it is checked first.
-        If Strings.Left(Get15s, 2) = "10" Then
+        If Strings.Left(cardval, 2) = "10" Then
             Get15sValue = 10
         Else
-            Get15s = Mid(Get15s, 1, 1)
-            Select Case Mid(Get15s, 1)
+            cardval = Mid(cardval, 1, 1)
+            Select Case cardval
                 Case "J", "Q", "K"
                     Get15sValue = 10
                 Case "A"
                     Get15sValue = 1
                 Case Else
                     ' Val returns 0 for text that does not start with a digit.
-                    Get15sValue = Val(Get15s)
+                    Get15sValue = Val(cardval)
             End Select
         End If
     End Function

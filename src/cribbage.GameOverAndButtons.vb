@@ -19,18 +19,18 @@ Partial Public Class cribbage
         Dim dskunkpts As Object
         Dim dskunkgames As Object
         Dim eachpoint As Object
-        Dim chkcurrency As Object
-        Dim strpenny As Object
+        Dim currency As Object
+        Dim strwinbonus As Object
         Dim sr As StreamReader
         Dim sw As StreamWriter
         Dim file As String
         Dim line As Object
         Dim Pennies As Object
-        Dim cp As Object
-        Dim strc As Object
+        Dim currencies As Object
+        Dim stake As Object
         Dim Message As Object
         Dim txtskunk As Object
-        Dim strskunk As Object
+        Dim strdskunk As Object
         Dim extraptsforskunk As Object
         Dim e As System.EventArgs
 
@@ -90,7 +90,7 @@ Partial Public Class cribbage
             ' These defaults are the same values written when the file is first created, and they
             ' hold for any key the file lacks.
             eachpoint = 1
-            chkcurrency = "penny"
+            currency = "penny"
             skunkpts = 0
             skunkgames = 1
             dskunkpts = 0
@@ -103,7 +103,7 @@ Partial Public Class cribbage
                 If Strings.Left(line, Len("txtEachPoint=")) = "txtEachPoint=" Then
                     eachpoint = Val(Strings.Right(line, Len(line) - Len("txtEachPoint=")))
                 ElseIf Strings.Left(line, Len("cboCurrency=")) = "cboCurrency=" Then
-                    chkcurrency = Strings.Right(line, Len(line) - Len("cboCurrency="))
+                    currency = Strings.Right(line, Len(line) - Len("cboCurrency="))
                 ElseIf Strings.Left(line, Len("txtSkunkPoints=")) = "txtSkunkPoints=" Then
                     skunkpts = Val(Strings.Right(line, Len(line) - Len("txtSkunkPoints=")))
                 ElseIf Strings.Left(line, Len("txtSkunkGames=")) = "txtSkunkGames=" Then
@@ -119,13 +119,13 @@ Partial Public Class cribbage
             sr.Close()
             txtskunk = ""
 
-            strskunk = ""
+            strdskunk = ""
 
             extraptsforskunk = 0
             ' The later line wins, so a nonzero games count replaces the points text. With the
             ' defaults (points 0, games 1) txtskunk ends as "extra 1 game."
-            If dskunkpts > 0 Then strskunk = "extra " & dskunkpts & " points."
-            If dskunkgames > 0 Then strskunk = "extra " & dskunkgames & " games."
+            If dskunkpts > 0 Then strdskunk = "extra " & dskunkpts & " points."
+            If dskunkgames > 0 Then strdskunk = "extra " & dskunkgames & " games."
             If skunkpts > 0 Then txtskunk = "extra " & skunkpts & " points."
             If skunkgames > 0 Then txtskunk = "extra " & skunkgames & " game."
 
@@ -136,16 +136,16 @@ Partial Public Class cribbage
                 txtpscore.Text = 121
                 PGame = PGame + 1
                 If extraptsforgamewin > 0 Then
-                    strpenny = " You get an extra " & extraptsforgamewin & " points for winning the game." & vbLf & vbCr
+                    strwinbonus = " You get an extra " & extraptsforgamewin & " points for winning the game." & vbLf & vbCr
                 Else
-                    strpenny = ""
+                    strwinbonus = ""
                 End If
 
                 'Dbl skunk
                 If cscore <= 60 Then
                     PGame = PGame + dskunkgames
                     extraptsforskunk = dskunkpts
-                    txtskunk = strpenny & " You double skunked the computer and so get an " & strskunk
+                    txtskunk = strwinbonus & " You double skunked the computer and so get an " & strdskunk
 
                     'Skunk
                 ElseIf cscore <= 90 Then
@@ -153,7 +153,7 @@ Partial Public Class cribbage
                     extraptsforskunk = skunkpts
                     ' txtskunk still holds the single-skunk phrase from the lines above, and this
                     ' line wraps it before overwriting it.
-                    txtskunk = strpenny & " You skunked the computer and so get an " & txtskunk
+                    txtskunk = strwinbonus & " You skunked the computer and so get an " & txtskunk
 
                 Else
                     txtskunk = ""
@@ -176,22 +176,22 @@ Partial Public Class cribbage
                 CGame = CGame + 1
 
                 If extraptsforgamewin > 0 Then
-                    strpenny = " I get an extra " & extraptsforgamewin & " points for winning the game." & vbLf & vbCr
+                    strwinbonus = " I get an extra " & extraptsforgamewin & " points for winning the game." & vbLf & vbCr
                 Else
-                    strpenny = ""
+                    strwinbonus = ""
                 End If
 
                 'Double skunk
                 If pscore <= 60 Then
                     CGame = CGame + dskunkgames
                     extraptsforskunk = 0 - dskunkpts
-                    txtskunk = strpenny & " You were double skunked and so I get an " & strskunk
+                    txtskunk = strwinbonus & " You were double skunked and so I get an " & strdskunk
 
                     'Skunk
                 ElseIf pscore <= 90 Then
                     CGame = CGame + skunkgames
                     extraptsforskunk = 0 - skunkpts
-                    txtskunk = strpenny & " You were skunked and so I get an " & txtskunk
+                    txtskunk = strwinbonus & " You were skunked and so I get an " & txtskunk
 
                 Else
                     txtskunk = ""
@@ -224,13 +224,13 @@ Partial Public Class cribbage
 
             ' "penny" becomes "pence". Any other currency name gets an "s" unless it already ends
             ' in one.
-            If chkcurrency = "penny" Then
-                cp = "pence"
+            If currency = "penny" Then
+                currencies = "pence"
             Else
-                If Strings.Right(chkcurrency, 1) <> "s" Then
-                    cp = chkcurrency & "s"
+                If Strings.Right(currency, 1) <> "s" Then
+                    currencies = currency & "s"
                 Else
-                    cp = chkcurrency
+                    currencies = currency
                 End If
             End If
 
@@ -240,20 +240,20 @@ Partial Public Class cribbage
             If Pennies < 0 Then
                 ' eachpoint is applied only for display, and the saved balance stays in points.
                 ' For example, -15 at 2 a point shows "30 pence down."
-                Message = Abs(Pennies) * eachpoint & " " & cp & " down."
+                Message = Abs(Pennies) * eachpoint & " " & currencies & " down."
             ElseIf Pennies > 0 Then
-                Message = Abs(Pennies) * eachpoint & " " & cp & " up."
+                Message = Abs(Pennies) * eachpoint & " " & currencies & " up."
             Else
                 Message = " even."
             End If
 
             ' At 1 a point the text reads " a penny". Otherwise it reads like " 2 pence".
             If eachpoint <> 1 Then
-                strc = " " & eachpoint & " " & cp
+                stake = " " & eachpoint & " " & currencies
             Else
-                strc = " a " & chkcurrency
+                stake = " a " & currency
             End If
-            frmGameOver.lblPlayersPennies.Text = "If playing " & strc & " a point, you would be " & Message
+            frmGameOver.lblPlayersPennies.Text = "If playing " & stake & " a point, you would be " & Message
 
             '-------------------------------------------------------------------------------
             'write crbgames.crb

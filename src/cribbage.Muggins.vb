@@ -12,11 +12,11 @@ Partial Public Class cribbage
         ' Uses slots 1..start, so cardcount must not exceed 10.
         Static ActualPlayarray(10)
 
-        Dim j, i, k, MaxPospairs, IsSequence, start As Integer
+        Dim j, i, k, LongestRun, IsSequence, start As Integer
 
         If cardcount < 3 Then Return 0
 
-        MaxPospairs = 1
+        LongestRun = 1
 
         start = 3
 
@@ -75,16 +75,16 @@ Partial Public Class cribbage
             Next i
 
             ' Only a window that is entirely consecutive counts. A partial run inside it does not.
-            If IsSequence > MaxPospairs And IsSequence = start Then
-                MaxPospairs = IsSequence
+            If IsSequence > LongestRun And IsSequence = start Then
+                LongestRun = IsSequence
             End If
 
             start = start + 1
 
         Loop While start <= cardcount
 
-        If MaxPospairs > 2 Then
-            Return MaxPospairs
+        If LongestRun > 2 Then
+            Return LongestRun
         Else
             Return 0
         End If
@@ -292,7 +292,7 @@ Partial Public Class cribbage
 
         If GameOver = True Then Exit Sub
 
-        Dim playedhand, VOER, i
+        Dim playedhand, OverUnder, i
 
         Dim PlayerScore
 
@@ -329,7 +329,7 @@ Partial Public Class cribbage
 
         End If
 
-        VOER = "under"
+        OverUnder = "under"
 
         SeeIFGameOver()
 
@@ -350,7 +350,7 @@ Partial Public Class cribbage
 
             pscore = pscore + pActualScore
 
-            VOER = "over"
+            OverUnder = "over"
 
         Else
 
@@ -387,10 +387,10 @@ Partial Public Class cribbage
             Else
 
                 If Abs(PlayerScore - pActualScore) = 1 Then
-                    CustMsgBox(msgboxtxt & " You actually " & VOER & " scored by " & Abs(PlayerScore - pActualScore) & " point" & vbLf, msgboxtitle)
+                    CustMsgBox(msgboxtxt & " You actually " & OverUnder & " scored by " & Abs(PlayerScore - pActualScore) & " point" & vbLf, msgboxtitle)
                 Else
 
-                    CustMsgBox(msgboxtxt & " You actually " & VOER & " scored by " & Abs(PlayerScore - pActualScore) & " points" & vbLf, msgboxtitle)
+                    CustMsgBox(msgboxtxt & " You actually " & OverUnder & " scored by " & Abs(PlayerScore - pActualScore) & " points" & vbLf, msgboxtitle)
                 End If
 
 

@@ -367,31 +367,31 @@ PlayCardType:
                                             lblCscoreMsg.Text = lblCscoreMsg.Text & " and a Sequence for " & ctr
                                         End If
 
-                                        ' x2 keeps just the label for the largest pair group,
+                                        ' pairText keeps just the label for the largest pair group,
                                         ' because the 2, 4 and 6 added to cscore already sum
                                         ' to that group's total.
-                                        Dim x2 As Object = ""     'short term field
+                                        Dim pairText As Object = ""     'short term field
                                         If getSeqValue(cCardtxt(p)) = getSeqValue(PlayCard(x)) Then
                                             cscore = cscore + 2
-                                            x2 = " and Pair for 2"
+                                            pairText = " and Pair for 2"
                                             'Check pair of three and four
 
                                             If x > 1 Then
                                                 If getSeqValue(cCardtxt(p)) = getSeqValue(PlayCard(x - 1)) Then
                                                     cscore = cscore + 4
-                                                    x2 = " and Pair Royal for 6"
+                                                    pairText = " and Pair Royal for 6"
                                                     'Better check for Double Pair Royal
                                                     If x > 2 Then
                                                         If getSeqValue(cCardtxt(p)) = getSeqValue(PlayCard(x - 2)) Then
                                                             cscore = cscore + 6
-                                                            x2 = " and Double Pair Royal for 12"
+                                                            pairText = " and Double Pair Royal for 12"
                                                         End If
                                                     End If
                                                 End If
                                             End If
                                         End If
 
-                                        lblCscoreMsg.Text = lblCscoreMsg.Text & x2
+                                        lblCscoreMsg.Text = lblCscoreMsg.Text & pairText
 
                                         Exit For
 
