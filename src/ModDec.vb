@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 Imports System.Runtime.InteropServices
-Imports VB = Microsoft.VisualBasic
 Module ModDec
     Delegate Function DelegateCallBack(ByVal hwnd As Long, ByVal lparam As Long) As Long
     Public mCancel As Boolean

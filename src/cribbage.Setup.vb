@@ -41,9 +41,6 @@ Partial Public Class cribbage
     ''' code is stored in Tag whether or not it matches a case.
     ''' </summary>
     Public Sub displayCard(ByRef imgcard As PictureBox, ByVal txtcard As String)
-        Dim cardstring As String
-
-        cardstring = txtcard
         ' The Tag is set before the lookup, so an unrecognised code still lands in Tag. In that
         ' case the image is left unchanged.
         imgcard.Tag = txtcard
